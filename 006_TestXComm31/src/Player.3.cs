@@ -1,0 +1,428 @@
+using System;
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using Microsoft.VisualBasic.Compatibility.VB6;
+using AxDrive_Xcomm;
+using AxComctlLib;
+using System.Windows.Forms;
+
+namespace TestXComm31;
+
+internal partial class Player : Form
+{
+	private void Command11_Click(object eventSender, EventArgs eventArgs)
+	{
+		if (Conversion.Val(Conversions.ToString(Id_Player)) == 5.0)
+		{
+			short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+			short arg = 1;
+			string value = Strings.Trim(Text1.Text);
+			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("OPEN", ref id, ref arg, ref value);
+		}
+	}
+
+	private void Command12_Click(object eventSender, EventArgs eventArgs)
+	{
+		if (Conversion.Val(Conversions.ToString(Id_Player)) == 5.0)
+		{
+			short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+			short arg = 1;
+			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("TIME _TRACK", ref id, ref arg);
+		}
+	}
+
+	private void Command13_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("EJECT_CD", ref id, ref arg);
+	}
+
+	private void Command14_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("CLOSE_CD", ref id, ref arg);
+	}
+
+	private void Command15_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_TRACK", ref id, ref arg);
+	}
+
+	private void Command16_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("IS_PLAY", ref id, ref arg);
+	}
+
+	private void Command17_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("IS_PRESENT", ref id, ref arg);
+	}
+
+	private void Command18_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_STATUS", ref id, ref arg);
+	}
+
+	private void Command19_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_CD_ID", ref id, ref arg);
+	}
+
+	private void Command2_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("PLAY", ref id, ref arg);
+	}
+
+	private void Command20_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_CD_LEN", ref id, ref arg);
+	}
+
+	private void Command21_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("PREV_TRACK", ref id, ref arg);
+	}
+
+	private void Command22_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("NEXT_TRACK", ref id, ref arg);
+	}
+
+	private void Command23_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("LOAD_WAMP", ref id, ref arg);
+	}
+
+	private void Command24_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("VISIBLE", ref id, ref arg);
+	}
+
+	private void Command25_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("EXIT", ref id, ref arg);
+	}
+
+	private void Command26_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("REPEAT", ref id, ref arg);
+	}
+
+	private void Command27_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("RANDOM", ref id, ref arg);
+	}
+
+	private void Command28_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("EQ_ON", ref id, ref arg);
+	}
+
+	private void Command29_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("EQ_AUTO", ref id, ref arg);
+	}
+
+	private void Command3_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("RESUME", ref id, ref arg);
+	}
+
+	private void Command30_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("LOAD_LIST", ref id, ref arg);
+	}
+
+	private void Command31_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("READ_EQ", ref id, ref arg);
+	}
+
+	private void Command4_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("STOP", ref id, ref arg);
+	}
+
+	private void Command5_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("CLOSE", ref id, ref arg);
+	}
+
+	private void Command6_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("PAUSE", ref id, ref arg);
+	}
+
+	private void Command7_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = RateValue.Text;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("RATE", ref id, ref arg, ref value);
+		RateValue.Text = value;
+	}
+
+	private void Command8_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = VolTxt.Text;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("VOL", ref id, ref arg, ref value);
+		VolTxt.Text = value;
+	}
+
+	private void Command9_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = VolRight.Text;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("VOL_RIGHT", ref id, ref arg, ref value);
+		VolRight.Text = value;
+	}
+
+	private void Command10_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = VolLeft.Text;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("VOL_LEFT", ref id, ref arg, ref value);
+		VolLeft.Text = value;
+	}
+
+	private void Player_Load(object eventSender, EventArgs eventArgs)
+	{
+		Top = (int)Math.Round(Support.TwipsToPixelsY(5000.0));
+		Left = (int)Math.Round(Support.TwipsToPixelsX(2000.0));
+		string file = "boot.dat";
+		string section = "Root";
+		string key = "Sys";
+		string defaultValue = "*";
+		ABS_Root = My.MyProject.Forms.Form1.XComm1.IntSyswin(3, ref file, ref section, ref key, ref defaultValue);
+		for (short num = 1; num <= 5; num++)
+		{
+			if (Option1[num].Checked)
+			{
+				Id_Player = num;
+			}
+		}
+		if (Option1[900].Checked)
+		{
+			Id_Player = 900;
+		}
+		short arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_VOL", ref Id_Player, ref arg);
+		arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_AUTO_REPLY", ref Id_Player, ref arg);
+		arg = 1;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("READ_EQ", ref Id_Player, ref arg);
+	}
+
+	private void List1_SelectedIndexChanged(object eventSender, EventArgs eventArgs)
+	{
+		string text = List1.Text;
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = Support.Format(Conversion.Val(Strings.Mid(text, 1, 3)), "00", Constants.vbSunday, Constants.vbFirstJan1) + ":00:00:00";
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_TRACK", ref id, ref arg, ref value);
+	}
+
+	private void Move_Renamed_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = MoveFrame.Text;
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("MOVE", ref id, ref arg, ref value);
+		MoveFrame.Text = value;
+	}
+
+	private void Option1_CheckedChanged(object eventSender, EventArgs eventArgs)
+	{
+		if (Conversions.ToBoolean(NewLateBinding.LateGet(eventSender, null, "Checked", new object[0], null, null, null)))
+		{
+			short index = Option1.GetIndex((RadioButton)eventSender);
+			for (short num = 1; num <= 5; num = (short)unchecked(num + 1))
+			{
+				if (Option1[num].Checked)
+				{
+					Id_Player = num;
+					short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+					short arg = 1;
+					My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_VOL", ref id, ref arg);
+				}
+			}
+			if (Option1[900].Checked)
+			{
+				Id_Player = 900;
+				short id = 900;
+				short arg = 1;
+				My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_VOL", ref id, ref arg);
+			}
+		}
+	}
+
+	private void Check1_CheckStateChanged(object eventSender, EventArgs eventArgs)
+	{
+		if (Check1.CheckState == CheckState.Checked)
+		{
+			short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+			short arg = 1;
+			string value = "1";
+			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("AUTO_REPLY", ref id, ref arg, ref value);
+		}
+		else
+		{
+			short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+			short arg = 1;
+			string value = "0";
+			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("AUTO_REPLY", ref id, ref arg, ref value);
+		}
+	}
+
+	private void Slider_ClickEvent(object eventSender, EventArgs eventArgs)
+	{
+		Module1.Pausa = true;
+	}
+
+	private void Slider_MouseUpEvent(object eventSender, ISliderEvents_MouseUpEvent eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = Strings.Trim(Conversions.ToString(Slider.Value));
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_SG_POS", ref id, ref arg, ref value);
+		Module1.Pausa = false;
+	}
+
+	private void Slider_Scroll(object eventSender, EventArgs eventArgs)
+	{
+		LabelInfo.Text = "Position : " + Module1.FormatTime(checked((short)Slider.Value)) + " / " + Module1.FormatTime(checked((short)Slider.Max)) + " [" + Strings.Mid(Conversion.Str(Conversion.Int((double)Slider.Value / (double)Slider.Max * 100.0)), 2) + "%]";
+		Module1.Pausa = true;
+	}
+
+	private void SliderVol_ClickEvent(object eventSender, EventArgs eventArgs)
+	{
+		Module1.Pausa = true;
+	}
+
+	private void SliderVol_MouseUpEvent(object eventSender, ISliderEvents_MouseUpEvent eventArgs)
+	{
+		Module1.Pausa = false;
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = Strings.Trim(Conversions.ToString(SliderVol.Value));
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_VOL", ref id, ref arg, ref value);
+	}
+
+	private void SliderBal_Scroll(object eventSender, EventArgs eventArgs)
+	{
+		Module1.Pausa = true;
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = Strings.Trim(Conversions.ToString(SliderBal.Value));
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_BAL", ref id, ref arg, ref value);
+		short num = (short)Math.Round(Conversion.Int((SliderBal.Value - 127.0) / 1.27));
+		string text;
+		if (num == 0)
+		{
+			text = "   CENTER";
+		}
+		else if (num < 0)
+		{
+			text = Strings.Right("   " + Conversions.ToString(Math.Abs(num)), 3) + "% LEFT";
+		}
+		else
+		{
+			text = Strings.Right("   " + Conversions.ToString(num), 3) + "% RIGHT";
+		}
+		LabelInfo.Text = "BALANCE:" + text;
+	}
+
+	private void Player_MouseMove(object eventSender, MouseEventArgs eventArgs)
+	{
+        Module1.Pausa = false;
+	}
+
+	private void Timer1_Tick(object eventSender, EventArgs eventArgs)
+	{
+		if (Check2.CheckState != CheckState.Unchecked)
+		{
+			short arg1 = 1;
+			short arg2 = 1;
+			if (My.MyProject.Forms.Form1.XComm1.PLC_OUT(Conversions.ToString(521), ref arg1, ref arg2))
+			{
+				short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+				short arg = 1;
+				My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("PLAY", ref id, ref arg);
+			}
+			arg1 = 1;
+			arg2 = 1;
+			if (My.MyProject.Forms.Form1.XComm1.PLC_OUT(Conversions.ToString(522), ref arg1, ref arg2))
+			{
+				short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+				short arg = 1;
+				My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("STOP", ref id, ref arg);
+			}
+			arg1 = 1;
+			arg2 = 1;
+			if (My.MyProject.Forms.Form1.XComm1.PLC_OUT(Conversions.ToString(523), ref arg1, ref arg2))
+			{
+				short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+				short arg = 1;
+				My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("PREV_TRACK", ref id, ref arg);
+			}
+			arg1 = 1;
+			arg2 = 1;
+			if (My.MyProject.Forms.Form1.XComm1.PLC_OUT(Conversions.ToString(524), ref arg1, ref arg2))
+			{
+				short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+				short arg = 1;
+				My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("NEXT_TRACK", ref id, ref arg);
+			}
+		}
+	}
+}

@@ -19,6 +19,8 @@ namespace Drive_Xcomm
     [ComImport()]
     public interface _XComm
     {
+        [DispId(1745027072)]
+        bool DisabledServer { [DispId(1745027072)] [MethodImpl(MethodImplOptions.InternalCall)] get; [DispId(1745027072)] [MethodImpl(MethodImplOptions.InternalCall)] [param: In] set; }
 
 
         // Original DispId: &H60030006

@@ -20,7 +20,7 @@ namespace Drive_Xcomm
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("Drive_Xcomm.__XComm\0\0")]
     [TypeLibType(TypeLibTypeFlags.FControl)]
-    public class XCommClass : _XComm, XComm, __XComm_Event
+    public partial class XCommClass : _XComm, XComm, __XComm_Event
     {
         /// <summary>
         /// Each member follows the same pattern: InternalCall with MethodCodeType.Runtime lets the
@@ -39,7 +39,7 @@ namespace Drive_Xcomm
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(0x60030007)]
-        public virtual extern void ReadCard([In] int VAddress, [In, Out] ref short Svr, [In, MarshalAs(UnmanagedType.BStr)] [Optional, Out] ref string Pwr);
+        extern void _XComm.ReadCard([In] int VAddress, [In, Out] ref short Svr, [In, MarshalAs(UnmanagedType.BStr)] [Optional, Out] ref string Pwr);
         /// <summary>
         /// The component returns a COM boolean, which interop marshals to bool. The same holds for
         /// every bool return in this class.
@@ -114,7 +114,7 @@ namespace Drive_Xcomm
         /// </summary>
         [DispId(0x6003002e)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void ReadLogCard([In] int VAddress, [In, Out] ref int Srv);
+        extern void _XComm.ReadLogCard([In] int VAddress, [In, Out] ref int Srv);
         /// <summary>
         /// Srv is an int here, as in ReadLogCard. Pwr is required, not Optional.
         /// </summary>
@@ -313,7 +313,7 @@ namespace Drive_Xcomm
         public virtual extern void ReadDisplay([In] short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
         [DispId(0x600300df)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void ResetButtonDSP([In] short Button, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
+        extern void _XComm.ResetButtonDSP([In] short Button, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
         [DispId(0x600300f0)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -337,7 +337,7 @@ namespace Drive_Xcomm
         public virtual extern void SubCode([In] int Code, [In, Out] ref short Ind, [In, Out] ref short Srv, [Optional, In, Out, MarshalAs(UnmanagedType.BStr)] ref string Value, [Optional, In, Out, MarshalAs(UnmanagedType.BStr)] ref string Pwr);
         [DispId(0x600300fc)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void ReadLogCassaforte([In] short Value, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
+        extern void _XComm.ReadLogCassaforte([In] short Value, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
         /// <summary>
         /// All card fields after CodeImp are by ref and may be rewritten by the component. Data1
         /// and Data2 are Optional ints.
@@ -377,7 +377,7 @@ namespace Drive_Xcomm
         public virtual extern void CommandScene([In, MarshalAs(UnmanagedType.BStr)] string Value, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(0x60030151)]
-        public virtual extern void ReadDimmer([In] short Ind, [In, Out] ref short Srv);
+        extern void _XComm.ReadDimmer([In] short Ind, [In, Out] ref short Srv);
         [DispId(0x60030152)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void WriteDimmer([In] short Register, [In, Out] ref short Value, [In, Out] ref short Ind, [In, Out] ref short Srv, [In, Out, MarshalAs(UnmanagedType.BStr)] [Optional] ref string Pwr);
@@ -564,7 +564,7 @@ namespace Drive_Xcomm
         public virtual extern void CheckPhone([In, MarshalAs(UnmanagedType.BStr)] string NPhone, [In, Out] ref int Ind, [In, Out] ref short Srv, [DefaultParameterValue((short) 0), Optional, In, Out] ref short MasterHP);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(0x60030220)]
-        public virtual extern void ReadPhone([In] int Ind, [In, Out] ref short Srv, [DefaultParameterValue((short) 0), In, Out, Optional] ref short MasterHP);
+        extern void _XComm.ReadPhone([In] int Ind, [In, Out] ref short Srv, [DefaultParameterValue((short) 0), In, Out, Optional] ref short MasterHP);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(0x60030221)]
         public virtual extern void DeleteAllPhone([In] int Ind, [In, Out] ref short Srv, [DefaultParameterValue((short) 0), Optional, In, Out] ref short MasterHP);

@@ -115,61 +115,6 @@ namespace TestXComm31
 				}
 			}
 		}
-		public virtual TextBox Txt_Key { get; set; }
-		public virtual TextBox Txt_XML { get; set; }
-		public virtual Button Command17
-		{
-			get => _Command17;
-			set
-			{
-				if (_Command17 != null) _Command17.Click -= Command17_Click;
-				_Command17 = value;
-				if (_Command17 != null) _Command17.Click += Command17_Click;
-			}
-		}
-		public virtual Button Command16
-		{
-			get => _Command16;
-			set
-			{
-				if (_Command16 != null) _Command16.Click -= Command16_Click;
-				_Command16 = value;
-				if (_Command16 != null) _Command16.Click += Command16_Click;
-			}
-		}
-		public virtual Button Command15
-		{
-			get => _Command15;
-			set
-			{
-				if (_Command15 != null) _Command15.Click -= Command15_Click;
-				_Command15 = value;
-				if (_Command15 != null) _Command15.Click += Command15_Click;
-			}
-		}
-		public virtual Button Command14
-		{
-			get => _Command14;
-			set
-			{
-				if (_Command14 != null) _Command14.Click -= Command14_Click;
-				_Command14 = value;
-				if (_Command14 != null) _Command14.Click += Command14_Click;
-			}
-		}
-		public virtual Button Command13 { get; set; }
-		public virtual Button Command8 { get; set; }
-		public virtual Button Command12 { get; set; }
-		public virtual Timer Timer2
-		{
-			get => _Timer2;
-			set
-			{
-				if (_Timer2 != null) _Timer2.Tick -= Timer2_Tick;
-				_Timer2 = value;
-				if (_Timer2 != null) _Timer2.Tick += Timer2_Tick;
-			}
-		}
 		public virtual TextBox IndCass { get; set; }
 		public virtual Button WriteCode { get; set; }
 		public virtual Button Command9 { get; set; }
@@ -177,20 +122,11 @@ namespace TestXComm31
 		public virtual Button Command11 { get; set; }
 		public virtual Label Shape3 { get; set; }
 		public virtual GroupBox Frame2 { get; set; }
-		public virtual TextBox _Text_3 { get; set; }
-		public virtual TextBox _Text_2 { get; set; }
-		public virtual TextBox _Text_1 { get; set; }
-		public virtual TextBox _Text_0 { get; set; }
 		public virtual TextBox Text5 { get; set; }
 		public virtual CheckBox Check1 { get; set; }
-		public virtual Label _Label4_5 { get; set; }
 		public virtual Label Label1 { get; set; }
 		public virtual Label Label5 { get; set; }
 		public virtual Label Label6 { get; set; }
-		public virtual Label _LblF_3 { get; set; }
-		public virtual Label _LblF_2 { get; set; }
-		public virtual Label _LblF_1 { get; set; }
-		public virtual Label _LblF_0 { get; set; }
 		public virtual Label Label7 { get; set; }
 		public virtual Label Shape2 { get; set; }
 		public virtual GroupBox Frame1 { get; set; }

@@ -113,15 +113,6 @@ namespace TestXComm31
         private Button _Command12;
         private Timer _Timer2;
 
-        internal AxDrive_Xcomm.AxXComm XComm1 {
-            [DebuggerNonUserCode()]
-            get => _XComm1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => _XComm1 = value;
-        }
-
 
 
 
@@ -455,235 +446,50 @@ namespace TestXComm31
         private Button _Command1;
         private Label __Label8_2;
 
-        public Label _Label8_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label8_2;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label8_2 = value;
-        }
-
         private Label __Label8_1;
-
-        public Label _Label8_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label8_1;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label8_1 = value;
-        }
 
         private Label __Label10_4;
 
-        public Label _Label10_4 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label10_4;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label10_4 = value;
-        }
-
         private Label __TaskT_7;
-
-        public Label _TaskT_7 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_7;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_7 = value;
-        }
 
         private Label __Label10_3;
 
-        public Label _Label10_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label10_3;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label10_3 = value;
-        }
-
         private Label __TaskT_6;
-
-        public Label _TaskT_6 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_6;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_6 = value;
-        }
 
         private Label __Label10_2;
 
-        public Label _Label10_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label10_2;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label10_2 = value;
-        }
-
         private Label __TaskT_5;
-
-        public Label _TaskT_5 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_5;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_5 = value;
-        }
 
         private Label __Label10_1;
 
-        public Label _Label10_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label10_1;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label10_1 = value;
-        }
-
         private Label __TaskT_4;
-
-        public Label _TaskT_4 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_4;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_4 = value;
-        }
 
         private Label __Label10_0;
 
-        public Label _Label10_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label10_0;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label10_0 = value;
-        }
-
         private Label __TaskT_3;
 
-        public Label _TaskT_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_3;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_3 = value;
-        }
         private Label _Label9;
         private Label __Label8_0;
 
-        public Label _Label8_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label8_0;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label8_0 = value;
-        }
-
         private Label __TaskT_2;
 
-        public Label _TaskT_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_2;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_2 = value;
-        }
         private Label __TaskT_0;
-
-        public Label _TaskT_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_0;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_0 = value;
-        }
 
         private Label __TaskT_1;
 
-        public Label _TaskT_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __TaskT_1;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __TaskT_1 = value;
-        }
-
         private Label __Label4_4;
 
-        public Label _Label4_4 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label4_4;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label4_4 = value;
-        }
         private Label _Led3;
         private Label __Label4_3;
-
-        public Label _Label4_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label4_3;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label4_3 = value;
-        }
 
         private Label _Led2;
         private Label __Label4_2;
 
-        public Label _Label4_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label4_2;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label4_2 = value;
-        }
-
         private Label _Led1;
         private Label __Label4_1;
 
-        public Label _Label4_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label4_1;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label4_1 = value;
-        }
-
         private Label __Label4_0;
 
-        public Label _Label4_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Label4_0;
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set => __Label4_0 = value;
-        }
         private Label _Label3;
         private Label _Label2;
         private Label _Shape1;
@@ -719,129 +525,17 @@ namespace TestXComm31
         private ToolStripMenuItem _Lower;
         private ToolStripMenuItem _Video;
         private ToolStripMenuItem __SetR9_0;
-        public ToolStripMenuItem _SetR9_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __SetR9_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _SetR9_0_Click;
-                if (__SetR9_0 != null) {
-                    __SetR9_0.Click -= obj;
-                }
-                __SetR9_0 = value;
-                if (__SetR9_0 != null) {
-                    __SetR9_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __SetR9_1;
-
-        public ToolStripMenuItem _SetR9_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __SetR9_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _SetR9_1_Click;
-                if (__SetR9_1 != null) {
-                    __SetR9_1.Click -= obj;
-                }
-                __SetR9_1 = value;
-                if (__SetR9_1 != null) {
-                    __SetR9_1.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __SetR9_2;
 
-        public ToolStripMenuItem _SetR9_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __SetR9_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _SetR9_2_Click;
-                if (__SetR9_2 != null) {
-                    __SetR9_2.Click -= obj;
-                }
-                __SetR9_2 = value;
-                if (__SetR9_2 != null) {
-                    __SetR9_2.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __SetR9_3;
 
-        public ToolStripMenuItem _SetR9_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __SetR9_3;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _SetR9_3_Click;
-                if (__SetR9_3 != null) {
-                    __SetR9_3.Click -= obj;
-                }
-                __SetR9_3 = value;
-                if (__SetR9_3 != null) {
-                    __SetR9_3.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _SendSMS;
         private ToolStripMenuItem __Mail_0;
 
-        public ToolStripMenuItem _Mail_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Mail_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Mail_0_Click;
-                if (__Mail_0 != null) {
-                    __Mail_0.Click -= obj;
-                }
-                __Mail_0 = value;
-                if (__Mail_0 != null) {
-                    __Mail_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Mail_1;
 
-        public ToolStripMenuItem _Mail_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Mail_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Mail_1_Click;
-                if (__Mail_1 != null) {
-                    __Mail_1.Click -= obj;
-                }
-                __Mail_1 = value;
-                if (__Mail_1 != null) {
-                    __Mail_1.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _InternetMail;
         private ToolStripMenuItem _LedOff;
         private ToolStripMenuItem _LedON;
@@ -850,382 +544,43 @@ namespace TestXComm31
         private ToolStripMenuItem _LedPRX;
         private ToolStripMenuItem __setRele_0;
 
-        public ToolStripMenuItem _setRele_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __setRele_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _setRele_0_Click;
-                if (__setRele_0 != null) {
-                    __setRele_0.Click -= obj;
-                }
-                __setRele_0 = value;
-                if (__setRele_0 != null) {
-                    __setRele_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __setRele_1;
-
-        public ToolStripMenuItem _setRele_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __setRele_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _setRele_1_Click;
-                if (__setRele_1 != null) {
-                    __setRele_1.Click -= obj;
-                }
-                __setRele_1 = value;
-                if (__setRele_1 != null) {
-                    __setRele_1.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __setRele_2;
 
-        public ToolStripMenuItem _setRele_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __setRele_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _setRele_2_Click;
-                if (__setRele_2 != null) {
-                    __setRele_2.Click -= obj;
-                }
-                __setRele_2 = value;
-                if (__setRele_2 != null) {
-                    __setRele_2.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _Setoutprx;
         private ToolStripMenuItem _SetLed;
         private ToolStripMenuItem __Righe4_0;
 
-        public ToolStripMenuItem _Righe4_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_0_Click;
-                if (__Righe4_0 != null) {
-                    __Righe4_0.Click -= obj;
-                }
-                __Righe4_0 = value;
-                if (__Righe4_0 != null) {
-                    __Righe4_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Righe4_1;
-
-        public ToolStripMenuItem _Righe4_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_1_Click;
-                if (__Righe4_1 != null) {
-                    __Righe4_1.Click -= obj;
-                }
-                __Righe4_1 = value;
-                if (__Righe4_1 != null) {
-                    __Righe4_1.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __Righe4_2;
 
-        public ToolStripMenuItem _Righe4_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_2_Click;
-                if (__Righe4_2 != null) {
-                    __Righe4_2.Click -= obj;
-                }
-                __Righe4_2 = value;
-                if (__Righe4_2 != null) {
-                    __Righe4_2.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Righe4_3;
-
-        public ToolStripMenuItem _Righe4_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_3;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_3_Click;
-                if (__Righe4_3 != null) {
-                    __Righe4_3.Click -= obj;
-                }
-                __Righe4_3 = value;
-                if (__Righe4_3 != null) {
-                    __Righe4_3.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __Righe4_4;
 
-        public ToolStripMenuItem _Righe4_4 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_4;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_4_Click;
-                if (__Righe4_4 != null) {
-                    __Righe4_4.Click -= obj;
-                }
-                __Righe4_4 = value;
-                if (__Righe4_4 != null) {
-                    __Righe4_4.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Righe4_5;
-
-        public ToolStripMenuItem _Righe4_5 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_5;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_5_Click;
-                if (__Righe4_5 != null) {
-                    __Righe4_5.Click -= obj;
-                }
-                __Righe4_5 = value;
-                if (__Righe4_5 != null) {
-                    __Righe4_5.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __Righe4_6;
 
-        public ToolStripMenuItem _Righe4_6 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_6;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_6_Click;
-                if (__Righe4_6 != null) {
-                    __Righe4_6.Click -= obj;
-                }
-                __Righe4_6 = value;
-                if (__Righe4_6 != null) {
-                    __Righe4_6.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Righe4_7;
-
-        public ToolStripMenuItem _Righe4_7 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_7;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_7_Click;
-                if (__Righe4_7 != null) {
-                    __Righe4_7.Click -= obj;
-                }
-                __Righe4_7 = value;
-                if (__Righe4_7 != null) {
-                    __Righe4_7.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __Righe4_8;
 
-        public ToolStripMenuItem _Righe4_8 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Righe4_8;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Righe4_8_Click;
-                if (__Righe4_8 != null) {
-                    __Righe4_8.Click -= obj;
-                }
-                __Righe4_8 = value;
-                if (__Righe4_8 != null) {
-                    __Righe4_8.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Buzzer_0;
-
-        public ToolStripMenuItem _Buzzer_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Buzzer_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Buzzer_0_Click;
-                if (__Buzzer_0 != null) {
-                    __Buzzer_0.Click -= obj;
-                }
-                __Buzzer_0 = value;
-                if (__Buzzer_0 != null) {
-                    __Buzzer_0.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __Buzzer_1;
 
-        public ToolStripMenuItem _Buzzer_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Buzzer_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Buzzer_1_Click;
-                if (__Buzzer_1 != null) {
-                    __Buzzer_1.Click -= obj;
-                }
-                __Buzzer_1 = value;
-                if (__Buzzer_1 != null) {
-                    __Buzzer_1.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __Buzzer_2;
 
-        public ToolStripMenuItem _Buzzer_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __Buzzer_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _Buzzer_2_Click;
-                if (__Buzzer_2 != null) {
-                    __Buzzer_2.Click -= obj;
-                }
-                __Buzzer_2 = value;
-                if (__Buzzer_2 != null) {
-                    __Buzzer_2.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _Buzz;
         private ToolStripMenuItem __BackLight_0;
 
-        public ToolStripMenuItem _BackLight_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __BackLight_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _BackLight_0_Click;
-                if (__BackLight_0 != null) {
-                    __BackLight_0.Click -= obj;
-                }
-                __BackLight_0 = value;
-                if (__BackLight_0 != null) {
-                    __BackLight_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __BackLight_1;
-
-        public ToolStripMenuItem _BackLight_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __BackLight_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _BackLight_1_Click;
-                if (__BackLight_1 != null) {
-                    __BackLight_1.Click -= obj;
-                }
-                __BackLight_1 = value;
-                if (__BackLight_1 != null) {
-                    __BackLight_1.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __BackLight_2;
 
-        public ToolStripMenuItem _BackLight_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __BackLight_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _BackLight_2_Click;
-                if (__BackLight_2 != null) {
-                    __BackLight_2.Click -= obj;
-                }
-                __BackLight_2 = value;
-                if (__BackLight_2 != null) {
-                    __BackLight_2.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _Back;
         private ToolStripMenuItem _DSP;
         private ToolStripMenuItem _ArchivioLog;
@@ -1233,129 +588,16 @@ namespace TestXComm31
         private ToolStripMenuItem _CassForT;
         private ToolStripMenuItem __dimmerx_0;
 
-        public ToolStripMenuItem _dimmerx_0 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_0;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_0_Click;
-                if (__dimmerx_0 != null) {
-                    __dimmerx_0.Click -= obj;
-                }
-                __dimmerx_0 = value;
-                if (__dimmerx_0 != null) {
-                    __dimmerx_0.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __dimmerx_1;
-
-        public ToolStripMenuItem _dimmerx_1 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_1;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_1_Click;
-                if (__dimmerx_1 != null) {
-                    __dimmerx_1.Click -= obj;
-                }
-                __dimmerx_1 = value;
-                if (__dimmerx_1 != null) {
-                    __dimmerx_1.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __dimmerx_2;
 
-        public ToolStripMenuItem _dimmerx_2 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_2;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_2_Click;
-                if (__dimmerx_2 != null) {
-                    __dimmerx_2.Click -= obj;
-                }
-                __dimmerx_2 = value;
-                if (__dimmerx_2 != null) {
-                    __dimmerx_2.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __dimmerx_3;
-
-        public ToolStripMenuItem _dimmerx_3 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_3;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_3_Click;
-                if (__dimmerx_3 != null) {
-                    __dimmerx_3.Click -= obj;
-                }
-                __dimmerx_3 = value;
-                if (__dimmerx_3 != null) {
-                    __dimmerx_3.Click += obj;
-                }
-            }
-        }
 
         private ToolStripMenuItem __dimmerx_4;
 
-        public ToolStripMenuItem _dimmerx_4 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_4;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_4_Click;
-                if (__dimmerx_4 != null) {
-                    __dimmerx_4.Click -= obj;
-                }
-                __dimmerx_4 = value;
-                if (__dimmerx_4 != null) {
-                    __dimmerx_4.Click += obj;
-                }
-            }
-        }
-
         private ToolStripMenuItem __dimmerx_5;
 
-        public ToolStripMenuItem _dimmerx_5 {
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            get => __dimmerx_5;
-
-            [MethodImpl(MethodImplOptions.Synchronized)]
-            [DebuggerNonUserCode()]
-            set {
-                EventHandler obj = _dimmerx_5_Click;
-                if (__dimmerx_5 != null) {
-                    __dimmerx_5.Click -= obj;
-                }
-                __dimmerx_5 = value;
-                if (__dimmerx_5 != null) {
-                    __dimmerx_5.Click += obj;
-                }
-            }
-        }
         private ToolStripMenuItem _dimmer;
         private ToolStripMenuItem _StartSrv;
         private ToolStripMenuItem _StartWS;

@@ -3,6 +3,7 @@
 namespace Drive_Solririo
 {
     using System;
+    using Drive_Xcomm;
     using System.Runtime.InteropServices;
 
     /// <summary>

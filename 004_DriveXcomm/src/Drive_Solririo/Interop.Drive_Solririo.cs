@@ -1,4 +1,5 @@
 namespace Drive_Solririo {
+    using Drive_Xcomm;
     
     
     /// <summary>

@@ -1,4 +1,5 @@
 using System;
+using Drive_Xcomm;
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
 namespace Drive_Solririo

@@ -1,6 +1,7 @@
 namespace Drive_Solririo
 {
     using System;
+    using Drive_Xcomm;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 

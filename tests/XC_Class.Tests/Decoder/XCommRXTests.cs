@@ -2,6 +2,8 @@ using System.Collections.Generic;
 using System.Globalization;
 using System.Linq;
 using System.Threading;
+using System.Windows.Forms;
+using TestXComm31.Tests;
 using Xunit;
 using static XC_Class.XCommNet;
 
@@ -9,40 +11,53 @@ namespace XC_Class.Tests.Decoder
 {
     public class XCommRXTests
     {
-        // The events WindowsApplication1 handles, decoded under a culture whose decimal mark is ','.
-        [Fact]
-        public void ProgramEventsCarryTheirFields()
+        // A Form holding an XCommNet whose XComm stand-in plays the script lines, pumped until
+        // done(), under a culture whose decimal mark is ','.
+        private static void Run(System.Action<XCommNet> wire, System.Func<bool> done, params string[] lines) => StandIn.Run(s =>
         {
-            var got = new List<System.EventArgs>();
             CultureInfo culture = Thread.CurrentThread.CurrentCulture;
             Thread.CurrentThread.CurrentCulture = new CultureInfo("it-IT");
             try
             {
-                XCommRXScript.Run(n =>
-                {
-                    n.HPReadLogCard += (s, e) => got.Add(e);
-                    n.ReadLogCard += (s, e) => got.Add(e);
-                    n.StatusTermoreg += (s, e) => got.Add(e);
-                    n.StatusTermoregB += (s, e) => got.Add(e);
-                    n.StatusTermoregHP += (s, e) => got.Add(e);
-                    n.ReadCard += (s, e) => got.Add(e);
-                    n.InCard += (s, e) => got.Add(e);
-                    n.OutCard += (s, e) => got.Add(e);
-                    n.XMESSAGE += (s, e) => got.Add(e);
-                }, () => got.Count >= 8,
-                    "XCommRX|HPReadLogCard;1;30;12345;77;134;10:30;01/02/2024;False;3;1|0|2|0",
-                    "XCommRX|ReadLogCard;4242;35;08:15;;True;5;2|0|1|0",
-                    "XCommRX|StatusTermoreg;21.5;20;21;16;5;30;10;4;0;2;1;3;1|0|1|0",
-                    "XCommRX|StatusTermoregB;-3.25;20;21;16;5;30;10;0;0;2;1;3;1|0|1|0",
-                    "XCommRX|StatusTermoregHP;1;30;22.75;20;21;16;5;30;10;6;0;2;1;3;1|0|1|0",
-                    "XCommRX|ReadCard;2;987654;3;31/12/2025 23:59;1234;01/02/2024 10:30;1;4;1|0|1|0",
-                    "XCommRX|InCard;1;30;1234;555;2;31/12/2025;23:59;7;0;-1;3;1|0|1|0",
-                    "XCommRX|OutCard;1;31;1234;556;2;;;7;0;0;3;1|0|1|0");
+                s.Script(lines);
+                var net = new XCommNet();
+                wire(net);
+                var form = new Form();
+                form.Controls.Add(net);
+                form.Show();
+                s.WaitFor(done);
             }
             finally
             {
                 Thread.CurrentThread.CurrentCulture = culture;
             }
+        });
+
+        // The events WindowsApplication1 handles.
+        [Fact]
+        public void ProgramEventsCarryTheirFields()
+        {
+            var got = new List<System.EventArgs>();
+            Run(n =>
+            {
+                n.HPReadLogCard += (s, e) => got.Add(e);
+                n.ReadLogCard += (s, e) => got.Add(e);
+                n.StatusTermoreg += (s, e) => got.Add(e);
+                n.StatusTermoregB += (s, e) => got.Add(e);
+                n.StatusTermoregHP += (s, e) => got.Add(e);
+                n.ReadCard += (s, e) => got.Add(e);
+                n.InCard += (s, e) => got.Add(e);
+                n.OutCard += (s, e) => got.Add(e);
+                n.XMESSAGE += (s, e) => got.Add(e);
+            }, () => got.Count >= 8,
+                "XCommRX|HPReadLogCard;1;30;12345;77;134;10:30;01/02/2024;False;3;1|0|2|0",
+                "XCommRX|ReadLogCard;4242;35;08:15;;True;5;2|0|1|0",
+                "XCommRX|StatusTermoreg;21.5;20;21;16;5;30;10;4;0;2;1;3;1|0|1|0",
+                "XCommRX|StatusTermoregB;-3.25;20;21;16;5;30;10;0;0;2;1;3;1|0|1|0",
+                "XCommRX|StatusTermoregHP;1;30;22.75;20;21;16;5;30;10;6;0;2;1;3;1|0|1|0",
+                "XCommRX|ReadCard;2;987654;3;31/12/2025 23:59;1234;01/02/2024 10:30;1;4;1|0|1|0",
+                "XCommRX|InCard;1;30;1234;555;2;31/12/2025;23:59;7;0;-1;3;1|0|1|0",
+                "XCommRX|OutCard;1;31;1234;556;2;;;7;0;0;3;1|0|1|0");
             Assert.Equal(8, got.Count);
 
             var hp = Assert.IsType<HPReadLogCardEventArgs>(got[0]);
@@ -73,7 +88,7 @@ namespace XC_Class.Tests.Decoder
         public void UndecodableMessageRaisesXMESSAGE()
         {
             var got = new List<System.EventArgs>();
-            XCommRXScript.Run(n =>
+            Run(n =>
             {
                 n.XMESSAGE += (s, e) => got.Add(e);
                 n.ReadCard += (s, e) => got.Add(e);
@@ -96,7 +111,7 @@ namespace XC_Class.Tests.Decoder
         public void FieldsOutsideTheListAreFilled()
         {
             var got = new List<object>();
-            XCommRXScript.Run(n =>
+            Run(n =>
             {
                 n.XServerFault += () => got.Add("fault");
                 n.HPStatus += (s, e) => got.Add(e);

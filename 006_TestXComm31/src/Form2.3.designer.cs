@@ -1,7 +1,6 @@
 using System.Diagnostics;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.CompilerServices;
-using AxDrive_XcommLib;
 using System.ComponentModel;
 using System.Drawing;
 using Microsoft.VisualBasic;

@@ -12,7 +12,6 @@ namespace TestXComm31
 	using System.Windows.Forms;
 
 
-	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
 	partial class Player : System.Windows.Forms.Form
 	{
 
@@ -1892,111 +1891,5 @@ namespace TestXComm31
 			this.ResumeLayout(false);
 			this.PerformLayout();
 		}
-
-
-		internal System.Windows.Forms.GroupBox Frame4;
-		internal System.Windows.Forms.GroupBox Frame5;
-		public System.Windows.Forms.Panel Picture1;
-		public System.Windows.Forms.Label TrackTime;
-		public System.Windows.Forms.Label LabelInfo;
-		public AxComctlLib.AxSlider Slider;
-		public AxComctlLib.AxSlider _Slider1_0;
-		public AxComctlLib.AxSlider _Slider1_1;
-		public AxComctlLib.AxSlider _Slider1_2;
-		public AxComctlLib.AxSlider _Slider1_3;
-		public AxComctlLib.AxSlider _Slider1_4;
-		public AxComctlLib.AxSlider _Slider1_5;
-		public AxComctlLib.AxSlider _Slider1_6;
-		public AxComctlLib.AxSlider _Slider1_7;
-		public AxComctlLib.AxSlider _Slider1_8;
-		public AxComctlLib.AxSlider _Slider1_9;
-		public AxComctlLib.AxSlider _Slider1_10;
-		public System.Windows.Forms.Button Command21;
-		public System.Windows.Forms.Button Command22;
-		public System.Windows.Forms.Button Command23;
-		public System.Windows.Forms.Button Command24;
-		public System.Windows.Forms.Button Command25;
-		public System.Windows.Forms.Button Command26;
-		public System.Windows.Forms.Button Command27;
-		public System.Windows.Forms.Button Command28;
-		public System.Windows.Forms.Button Command29;
-		public System.Windows.Forms.Button Command30;
-		public System.Windows.Forms.Button Command31;
-		public System.Windows.Forms.CheckBox Check2;
-		public System.Windows.Forms.Timer Timer1;
-		public AxComctlLib.AxSlider SliderVol;
-		public AxComctlLib.AxSlider SliderBal;
-		public System.Windows.Forms.Label _Label1_0;
-		public System.Windows.Forms.Label _Led_1;
-		public System.Windows.Forms.Label _Led_4;
-		public System.Windows.Forms.Label _Led_2;
-		public System.Windows.Forms.Label _Led_3;
-		public System.Windows.Forms.Label _Label1_9;
-		public System.Windows.Forms.Label _Label3_0;
-		public System.Windows.Forms.Label _Led_0;
-		public System.Windows.Forms.Label _Label3_3;
-		public System.Windows.Forms.Label _Label3_2;
-		public System.Windows.Forms.Label _Label3_1;
-		public System.Windows.Forms.Label _Label3_4;
-		public System.Windows.Forms.GroupBox Frame3;
-		public System.Windows.Forms.RadioButton _Option1_900;
-		public System.Windows.Forms.RadioButton _Option1_1;
-		public System.Windows.Forms.RadioButton _Option1_2;
-		public System.Windows.Forms.RadioButton _Option1_3;
-		public System.Windows.Forms.RadioButton _Option1_4;
-		public System.Windows.Forms.CheckBox Check1;
-		public System.Windows.Forms.RadioButton _Option1_5;
-		public System.Windows.Forms.Button Command2;
-		public System.Windows.Forms.Button Command3;
-		public System.Windows.Forms.Button Command4;
-		public System.Windows.Forms.Button Command5;
-		public System.Windows.Forms.Button Command6;
-		public System.Windows.Forms.Label LabCurrentTime;
-		public System.Windows.Forms.Label _Label1_4;
-		public System.Windows.Forms.Label LabPlayer;
-		public System.Windows.Forms.GroupBox Frame2;
-		public System.Windows.Forms.Button Command20;
-		public System.Windows.Forms.Button Command19;
-		public System.Windows.Forms.Button Command18;
-		public System.Windows.Forms.Button Command17;
-		public System.Windows.Forms.Button Command16;
-		public System.Windows.Forms.Button Command15;
-		public System.Windows.Forms.Button Command14;
-		public System.Windows.Forms.Button Command13;
-		public System.Windows.Forms.Button Command11;
-		public System.Windows.Forms.TextBox Text1;
-		public System.Windows.Forms.ListBox List1;
-		public System.Windows.Forms.Button Command12;
-		public System.Windows.Forms.GroupBox Frame1;
-		public System.Windows.Forms.Button Command1;
-		public System.Windows.Forms.Button Move_Renamed;
-		public System.Windows.Forms.TextBox MoveFrame;
-		public System.Windows.Forms.TextBox RateValue;
-		public System.Windows.Forms.Button Command7;
-		public System.Windows.Forms.Button Command8;
-		public System.Windows.Forms.TextBox VolRight;
-		public System.Windows.Forms.Button Command9;
-		public System.Windows.Forms.TextBox VolLeft;
-		public System.Windows.Forms.Button Command10;
-		public System.Windows.Forms.TextBox VolTxt;
-		public System.Windows.Forms.Label LabProgress;
-		public System.Windows.Forms.Label _Label1_1;
-		public System.Windows.Forms.Label LabMove;
-		public System.Windows.Forms.Label _Label1_2;
-		public System.Windows.Forms.Label LabCurrentFrame;
-		public System.Windows.Forms.Label _Label1_3;
-		public System.Windows.Forms.Label LabFrameSec;
-		public System.Windows.Forms.Label _Label1_5;
-		public System.Windows.Forms.Label LabTotalTime;
-		public System.Windows.Forms.Label _Label1_6;
-		public System.Windows.Forms.Label LabStatus;
-		public System.Windows.Forms.Label _Label1_7;
-		public System.Windows.Forms.Label LabRate;
-		public System.Windows.Forms.Label _Label1_8;
-		public Microsoft.VisualBasic.Compatibility.VB6.LabelArray Label1;
-		public Microsoft.VisualBasic.Compatibility.VB6.LabelArray Label3;
-		public Microsoft.VisualBasic.Compatibility.VB6.LabelArray Led;
-		public Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray Option1;
-		public AxSliderArray.AxSliderArray Slider1;
 	}
 }

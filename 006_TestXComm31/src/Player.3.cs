@@ -10,6 +10,14 @@ namespace TestXComm31;
 
 internal partial class Player : Form
 {
+	private void Command1_Click(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = Strings.Trim(Text1.Text);
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("OPEN", ref id, ref arg, ref value);
+	}
+
 	private void Command11_Click(object eventSender, EventArgs eventArgs)
 	{
 		if (Conversion.Val(Conversions.ToString(Id_Player)) == 5.0)
@@ -356,6 +364,26 @@ internal partial class Player : Form
 		short arg = 1;
 		string value = Strings.Trim(Conversions.ToString(SliderVol.Value));
 		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_VOL", ref id, ref arg, ref value);
+	}
+
+	private void SliderVol_Scroll(object eventSender, EventArgs eventArgs)
+	{
+		LabelInfo.Text = "VOLUME: " + Strings.Trim(Conversions.ToString(SliderVol.Value));
+		Module1.Pausa = true;
+	}
+
+	// The eleven equalizer bands go out in the layout READ_EQ brings them back (PlayerMsg 101):
+	// two hex digits a band, band 0 first.
+	private void Slider1_ClickEvent(object eventSender, EventArgs eventArgs)
+	{
+		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
+		short arg = 1;
+		string value = "";
+		for (short band = 0; band <= 10; band++)
+		{
+			value += Strings.Right("0" + Conversion.Hex(Slider1[band].Value), 2);
+		}
+		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_EQ", ref id, ref arg, ref value);
 	}
 
 	private void SliderBal_Scroll(object eventSender, EventArgs eventArgs)

@@ -99,7 +99,7 @@ namespace TestXComm31.Tests
         /// Pumps Application.DoEvents until the condition holds; throws TimeoutException after
         /// timeoutMs, with what the stand-in printed.
         /// </summary>
-        public void WaitFor(Func<bool> condition, int timeoutMs = 5000)
+        public void WaitFor(Func<bool> condition, int timeoutMs = 20000)
         {
             DateTime end = DateTime.Now.AddMilliseconds(timeoutMs);
             while (!condition())

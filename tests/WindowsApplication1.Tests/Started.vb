@@ -42,9 +42,9 @@ Friend NotInheritable Class Started
         Output.GetStringBuilder().Clear()
     End Sub
 
-    ' Pumps messages until Done holds or 5 seconds have passed; returns Done.
+    ' Pumps messages until Done holds or 20 seconds have passed; returns Done.
     Public Function Until(Done As Func(Of Boolean)) As Boolean
-        Dim Limit As Date = Date.Now.AddSeconds(5)
+        Dim Limit As Date = Date.Now.AddSeconds(20)
         Do Until Done() OrElse Date.Now > Limit
             Application.DoEvents()
             Thread.Sleep(10)

@@ -205,9 +205,9 @@ namespace TestXComm31.Tests.Form1Jobs
                 form.Text5.Text = "3";
                 form.Text_Renamed[2].Text = "ciao";
 
-                Click(form.LblF[1]);
-                KeyDown(form.Text_Renamed[2], Keys.A);
-                KeyDown(form.Text_Renamed[2], Keys.Return);
+                Forms.Open.Raise(form.LblF[1], "OnClick", System.EventArgs.Empty);
+                Forms.Open.Raise(form.Text_Renamed[2], "OnKeyDown", new KeyEventArgs(Keys.A));
+                Forms.Open.Raise(form.Text_Renamed[2], "OnKeyDown", new KeyEventArgs(Keys.Return));
 
                 Assert.Contains("XComm ResetButtonDSP(2, 3, 1, )", s.Lines);
                 Assert.Equal(new[] { "XComm DSPWriteMsg(ciao, 3, 0, 0, 0, 0, 0, 3, 1, )" }, s.Lines.Where(l => l.StartsWith("XComm DSPWriteMsg")));

@@ -7,8 +7,7 @@ using System.Windows.Forms;
 namespace TestXComm31.Tests.Form1Jobs
 {
     // Form1 as the program starts it (My.MyProject.Forms.Form1), and what a user does on it that
-    // Windows Forms offers no call for: answering the InputBox and MsgBox dialogs, clicking a label,
-    // pressing a key in a text box.
+    // Windows Forms offers no call for: answering the InputBox and MsgBox dialogs.
     internal static class Form1Session
     {
         internal static TestXComm31.Form1 Open(StandIn s, params string[] script)
@@ -51,16 +50,6 @@ namespace TestXComm31.Tests.Form1Jobs
                 action();
             }
             return messages;
-        }
-
-        internal static void Click(Control control)
-        {
-            typeof(Control).GetMethod("OnClick", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(control, new object[] { EventArgs.Empty });
-        }
-
-        internal static void KeyDown(Control control, Keys key)
-        {
-            typeof(Control).GetMethod("OnKeyDown", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(control, new object[] { new KeyEventArgs(key) });
         }
     }
 }

@@ -147,9 +147,11 @@ namespace TestXComm31
 		}
 		private void Timer2_Tick(object eventSender, System.EventArgs eventArgs)
 		{
-			// A non-numeric address becomes 0. A value above the short range throws
-			// OverflowException on every tick.
-			short a2Address = checked((short) Math.Round(Conversion.Val(IndCass.Text)));
+			// A non-numeric address becomes 0. A value outside the short range is skipped on
+			// that tick.
+			double addressValue = Math.Round(Conversion.Val(IndCass.Text));
+			if (addressValue < short.MinValue || addressValue > short.MaxValue) return;
+			short a2Address = (short) addressValue;
 			short a3Numero = 67;
 			short a4Index = 1;
 			// Shape3 is shown whenever IH returns false.

@@ -87,6 +87,26 @@ namespace TestXComm31.Tests.Form1Jobs
         }
 
         [Fact]
+        public void TimersSkipAnAddressOutsideTheShortRangeAndGoOn()
+        {
+            StandIn.Run(s =>
+            {
+                TestXComm31.Form1 form = Open(s, "IH=False");
+                form.IndCass.Text = "40000";
+                form.Text5.Text = "40000";
+                form.Check1.Checked = true;
+                int ticks = s.Lines.Count(l => l == "XComm ConnectSRV()");
+
+                s.WaitFor(() => s.Lines.Count(l => l == "XComm ConnectSRV()") >= ticks + 2);
+                Assert.DoesNotContain(s.Lines, l => l.StartsWith("XComm IH(") || l.StartsWith("XComm ReadDisplay("));
+
+                form.IndCass.Text = "7";
+                form.Text5.Text = "4";
+                s.WaitFor(() => s.Lines.Contains("XComm IH(67, 7, 1)") && s.Lines.Contains("XComm ReadDisplay(4, 1, )"));
+            });
+        }
+
+        [Fact]
         public void ConnectionMenuTogglesTheServerAndStartsServerOrWorkstation()
         {
             StandIn.Run(s =>

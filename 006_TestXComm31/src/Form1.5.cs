@@ -69,8 +69,11 @@ namespace TestXComm31
 			if (Check1.CheckState == System.Windows.Forms.CheckState.Checked) {
 				DispTask = 1;
 				// Val reads the leading number of the text and gives 0 when there is none; a value
-				// outside the short range throws OverflowException in the checked cast.
-				XComm1.ReadDisplay(checked((short)Math.Round(Conversion.Val(Text5.Text))), ref DispTask);
+				// outside the short range is not read.
+				double DispAddr = Math.Round(Conversion.Val(Text5.Text));
+				if (DispAddr >= short.MinValue && DispAddr <= short.MaxValue) {
+					XComm1.ReadDisplay(checked((short)DispAddr), ref DispTask);
+				}
 			}
 		}
 		public void ChangeConnection_Click(System.Object eventSender, System.EventArgs eventArgs)

@@ -287,10 +287,14 @@ namespace TestXComm31 {
             latchLabel.Text = Conversions.ToString(latchComm.WL(latchAddress, ref optB, ref optA));
             Label markerLabel = Label1[9];
             AxDrive_Xcomm.AxXComm markerComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
-            short markerAddress = Conversions.ToShort(Text8.Text);
-            optB = 1;
-            markerLabel.Text = Conversions.ToString(markerComm.K0(markerAddress, ref optB));
-            Label1[10].Text = Conversions.ToString(TestXComm31.My.MyProject.Forms.Form1.XComm1.K1(Conversions.ToShort(Text9.Text)));
+            try {
+                short markerAddress = Conversions.ToShort(Text8.Text);
+                optB = 1;
+                markerLabel.Text = Conversions.ToString(markerComm.K0(markerAddress, ref optB));
+            } catch (InvalidCastException) { } catch (OverflowException) { }
+            try {
+                Label1[10].Text = Conversions.ToString(TestXComm31.My.MyProject.Forms.Form1.XComm1.K1(Conversions.ToShort(Text9.Text)));
+            } catch (InvalidCastException) { } catch (OverflowException) { }
             Text11.Text = TestXComm31.My.MyProject.Forms.Form1.XComm1.DataPoint(Text10.Text);
 		}
 
@@ -298,17 +302,21 @@ namespace TestXComm31 {
             TestXComm31.My.MyProject.Forms.Form1.XComm1.CallFilter(10);
             Label outputLabel = Label1[15];
             AxDrive_Xcomm.AxXComm outputComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
-            short outputAddress = Conversions.ToShort(Text13.Text);
             short index;
             short optA = 3;
             short optB = 1;
-            outputLabel.Text = Conversions.ToString(outputComm.OH(outputAddress, ref optA, ref optB));
+            try {
+                short outputAddress = Conversions.ToShort(Text13.Text);
+                outputLabel.Text = Conversions.ToString(outputComm.OH(outputAddress, ref optA, ref optB));
+            } catch (InvalidCastException) { } catch (OverflowException) { }
             Label inputLabel = Label1[16];
             AxDrive_Xcomm.AxXComm inputComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
-            short inputAddress = Conversions.ToShort(Text14.Text);
-            optB = 3;
-            optA = 1;
-            inputLabel.Text = Conversions.ToString(inputComm.IH(inputAddress, ref optB, ref optA));
+            try {
+                short inputAddress = Conversions.ToShort(Text14.Text);
+                optB = 3;
+                optA = 1;
+                inputLabel.Text = Conversions.ToString(inputComm.IH(inputAddress, ref optB, ref optA));
+            } catch (InvalidCastException) { } catch (OverflowException) { }
             index = 0;
 			do {
                 AxDrive_Xcomm.AxXComm lampComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
@@ -402,6 +410,8 @@ namespace TestXComm31 {
             AxDrive_Xcomm.AxXComm ioComm;
             short ioAddress;
             Drive_Xcomm.Flag io;
+            double ioValue = Math.Round(Conversion.Val(Text18.Text));
+            if (ioValue < short.MinValue || ioValue > short.MaxValue) return;
 
             ioComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
             ioAddress = checked((short)Math.Round(Conversion.Val(Text18.Text)));

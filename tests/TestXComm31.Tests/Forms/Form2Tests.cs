@@ -109,6 +109,26 @@ namespace TestXComm31.Tests.Forms
         }
 
         [Fact]
+        public void MonitorsSkipAnAddressThatIsNoShortAndGoOn()
+        {
+            StandIn.Run(s =>
+            {
+                s.Script("DataPoint=21.5", "CounterIn1=17");
+                Form2 form = OpenForm2();
+                form.Text8.Text = "";
+                form.Text9.Text = "x";
+                form.Text13.Text = "";
+                form.Text14.Text = "40000";
+                form.Text18.Text = "40000";
+
+                s.WaitFor(() => s.Lines.Count(l => l == "XComm DTHP(40000, 5, 1, 1, , )") >= 2);
+                s.WaitFor(() => form.Text11.Text == "21.5" && form.CounterValue[1].Text == "17");
+
+                Assert.DoesNotContain(s.Lines, l => l.StartsWith("XComm K0(") || l.StartsWith("XComm K1(") || l.StartsWith("XComm OH(") || l.StartsWith("XComm HP_ReadIO("));
+            });
+        }
+
+        [Fact]
         public void ReadCounterAsksForTheCounters()
         {
             StandIn.Run(s =>

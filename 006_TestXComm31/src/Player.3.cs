@@ -35,7 +35,7 @@ internal partial class Player : Form
 		{
 			short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
 			short arg = 1;
-			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("TIME _TRACK", ref id, ref arg);
+			My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("TIME_TRACK", ref id, ref arg);
 		}
 	}
 

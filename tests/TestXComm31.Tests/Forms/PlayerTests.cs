@@ -44,12 +44,14 @@ namespace TestXComm31.Tests.Forms
                 form.Command1.PerformClick();
                 form.Option1[5].Checked = true;
                 form.Command11.PerformClick();
+                form.Command12.PerformClick();
 
                 Assert.Equal(new[]
                 {
                     "XComm MultimediaPlayer(PLAY, 3, 1, )",
                     "XComm MultimediaPlayer(OPEN, 3, 1, Z:\\Track02.cda)",
                     "XComm MultimediaPlayer(OPEN, 5, 1, Z:\\Track02.cda)",
+                    "XComm MultimediaPlayer(TIME_TRACK, 5, 1, )",
                 }, s.Lines.Skip(start).Where(l => l.StartsWith("XComm MultimediaPlayer(") && !l.Contains("GET_VOL")));
             });
         }

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' The jobs of Form1 (../shared/notes/003-jobs.md), driven as the program starts it.
+' The jobs of Form1, driven as the program starts it.
 Public Class Form1Tests
 
     <Fact>

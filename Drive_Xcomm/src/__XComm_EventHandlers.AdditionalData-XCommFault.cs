@@ -4,7 +4,7 @@ namespace Drive_Xcomm
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// The handlers of the __XComm events that Drive_Xcomm.cs and Interop.Drive_Xcomm.45.cs do not
+    /// The handlers of the __XComm events that the other two __XComm_EventHandlers files do not
     /// declare. Each parameter list is that of the __XComm method of the same name; like the others
     /// they are ComVisible(false), the managed side of the COM event sink only.
     /// </summary>

@@ -54,7 +54,7 @@ namespace Drive_Xcomm
 			// A failing HRESULT surfaces here as an exception. Both fields are then left
 			// unchanged, so the next add tries the lookup again.
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out pConnectionPoint);
-			this.m_ConnectionPoint = (IConnectionPoint)pConnectionPoint;
+			this.m_ConnectionPoint = pConnectionPoint;
 			// Each Init makes a fresh list. Init runs only after the previous list was nulled
 			// together with the point.
 			this.m_aEventSinkHelpers = new ArrayList();

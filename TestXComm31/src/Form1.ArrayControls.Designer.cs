@@ -65,15 +65,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _LedOff != null;
-				if (flag)
+				if (_LedOff != null)
 				{
 					_LedOff.Click -= LedOff_Click;
 				}
 
 				_LedOff = value;
-				bool flag2 = _LedOff != null;
-				if (flag2)
+				if (_LedOff != null)
 				{
 					_LedOff.Click += LedOff_Click;
 				}
@@ -85,15 +83,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _LedON != null;
-				if (flag)
+				if (_LedON != null)
 				{
 					_LedON.Click -= LedON_Click;
 				}
 
 				_LedON = value;
-				bool flag2 = _LedON != null;
-				if (flag2)
+				if (_LedON != null)
 				{
 					_LedON.Click += LedON_Click;
 				}
@@ -105,15 +101,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _FlashSlow != null;
-				if (flag)
+				if (_FlashSlow != null)
 				{
 					_FlashSlow.Click -= FlashSlow_Click;
 				}
 
 				_FlashSlow = value;
-				bool flag2 = _FlashSlow != null;
-				if (flag2)
+				if (_FlashSlow != null)
 				{
 					_FlashSlow.Click += FlashSlow_Click;
 				}
@@ -125,15 +119,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _FlashFast != null;
-				if (flag)
+				if (_FlashFast != null)
 				{
 					_FlashFast.Click -= FlashFast_Click;
 				}
 
 				_FlashFast = value;
-				bool flag2 = _FlashFast != null;
-				if (flag2)
+				if (_FlashFast != null)
 				{
 					_FlashFast.Click += FlashFast_Click;
 				}
@@ -313,15 +305,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _ArchivioLog != null;
-				if (flag)
+				if (_ArchivioLog != null)
 				{
 					_ArchivioLog.Click -= ArchivioLog_Click;
 				}
 
 				_ArchivioLog = value;
-				bool flag2 = _ArchivioLog != null;
-				if (flag2)
+				if (_ArchivioLog != null)
 				{
 					_ArchivioLog.Click += ArchivioLog_Click;
 				}
@@ -333,15 +323,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _ReadLog != null;
-				if (flag)
+				if (_ReadLog != null)
 				{
 					_ReadLog.Click -= ReadLog_Click;
 				}
 
 				_ReadLog = value;
-				bool flag2 = _ReadLog != null;
-				if (flag2)
+				if (_ReadLog != null)
 				{
 					_ReadLog.Click += ReadLog_Click;
 				}
@@ -409,15 +397,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _StartSrv != null;
-				if (flag)
+				if (_StartSrv != null)
 				{
 					_StartSrv.Click -= StartSrv_Click;
 				}
 
 				_StartSrv = value;
-				bool flag2 = _StartSrv != null;
-				if (flag2)
+				if (_StartSrv != null)
 				{
 					_StartSrv.Click += StartSrv_Click;
 				}
@@ -429,15 +415,13 @@ namespace TestXComm31
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			[global::System.Diagnostics.DebuggerNonUserCode]
 			set {
-				bool flag = _StartWS != null;
-				if (flag)
+				if (_StartWS != null)
 				{
 					_StartWS.Click -= StartWS_Click;
 				}
 
 				_StartWS = value;
-				bool flag2 = _StartWS != null;
-				if (flag2)
+				if (_StartWS != null)
 				{
 					_StartWS.Click += StartWS_Click;
 				}

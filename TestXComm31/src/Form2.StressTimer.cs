@@ -14,7 +14,7 @@ namespace TestXComm31
 			object index = default;
 			Array values = Array.CreateInstance(typeof(object), 201);
 			object loopState = null;
-			if (Check8.CheckState != 0)
+			if (Check8.CheckState != CheckState.Unchecked)
 			{
 				short optA;
 				short optB;

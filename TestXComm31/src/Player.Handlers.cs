@@ -294,7 +294,7 @@ internal partial class Player : Form
 		if (Conversions.ToBoolean(NewLateBinding.LateGet(eventSender, null, "Checked", new object[0], null, null, null)))
 		{
 			short index = Option1.GetIndex((RadioButton)eventSender);
-			for (short num = 1; num <= 5; num = (short)unchecked(num + 1))
+			for (short num = 1; num <= 5; num++)
 			{
 				if (Option1[num].Checked)
 				{

@@ -18,9 +18,9 @@ internal sealed partial class __XComm_EventProvider : __XComm_Event, System.IDis
 	{
 		// The connection point is looked up by this interface ID; a failing HRESULT from
 		// FindConnectionPoint surfaces as an exception and no handler is added.
-		System.Guid IID_Dispatch = new System.Guid(new byte[] {182, 217, 4, 87, 38, 231, 110, 79, 151, 182, 86, 242, 120, 172, 109, 210});
+		System.Guid riid = new System.Guid(new byte[] {182, 217, 4, 87, 38, 231, 110, 79, 151, 182, 86, 242, 120, 172, 109, 210});
 		System.Runtime.InteropServices.ComTypes.IConnectionPoint tempIConnectionPoint = null;
-		m_ConnectionPointContainer.FindConnectionPoint(ref IID_Dispatch, out tempIConnectionPoint);
+		m_ConnectionPointContainer.FindConnectionPoint(ref riid, out tempIConnectionPoint);
 		m_ConnectionPoint = tempIConnectionPoint;
 		m_aEventSinkHelpers = new System.Collections.ArrayList();
 	}

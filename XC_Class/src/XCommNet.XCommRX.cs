@@ -60,12 +60,12 @@ namespace XC_Class
             ConstructorInfo Ctor = HandlerParams[1].ParameterType.GetConstructors()[0];
             ParameterInfo[] Params = Ctor.GetParameters();
             object[] Values = new object[Params.Length];
-            int F = 1;
+            int NextField = 1;
             try
             {
                 for (int i = 0; i < Params.Length; i++)
                 {
-                    Type T = Params[i].ParameterType.IsByRef ? Params[i].ParameterType.GetElementType() : Params[i].ParameterType;
+                    Type ArgType = Params[i].ParameterType.IsByRef ? Params[i].ParameterType.GetElementType() : Params[i].ParameterType;
                     switch (Params[i].Name)
                     {
                         case "Srv":
@@ -78,30 +78,30 @@ namespace XC_Class
                             Values[i] = e.xSCode;
                             break;
                         case "Log":
-                            int N = int.Parse((string)Values[i - 1], NumberStyles.None, CultureInfo.InvariantCulture);
-                            if (N >= EventiCassaforte.Length)
+                            int LogCode = int.Parse((string)Values[i - 1], NumberStyles.None, CultureInfo.InvariantCulture);
+                            if (LogCode >= EventiCassaforte.Length)
                             {
                                 return null;
                             }
-                            Values[i] = EventiCassaforte[N];
+                            Values[i] = EventiCassaforte[LogCode];
                             break;
                         default:
-                            if (T == typeof(long[]))
+                            if (ArgType == typeof(long[]))
                             {
-                                long[] Data = new long[Fields.Length - F];
+                                long[] Data = new long[Fields.Length - NextField];
                                 for (int j = 0; j < Data.Length; j++)
                                 {
-                                    Data[j] = long.Parse(Fields[F++], CultureInfo.InvariantCulture);
+                                    Data[j] = long.Parse(Fields[NextField++], CultureInfo.InvariantCulture);
                                 }
                                 Values[i] = Data;
                             }
                             else
                             {
-                                if (F >= Fields.Length)
+                                if (NextField >= Fields.Length)
                                 {
                                     return null;
                                 }
-                                Values[i] = Convert.ChangeType(Fields[F++], T, CultureInfo.InvariantCulture);
+                                Values[i] = Convert.ChangeType(Fields[NextField++], ArgType, CultureInfo.InvariantCulture);
                             }
                             break;
                     }
@@ -115,7 +115,7 @@ namespace XC_Class
             {
                 return null;
             }
-            if (F != Fields.Length)
+            if (NextField != Fields.Length)
             {
                 return null;
             }

@@ -157,7 +157,7 @@ Public Class Form1
         Dim Orig As String
         Dim Errcode As String
         Dim Switch As String
-        Dim urjig As String
+        Dim Tasca As String
 
         ' Any failing line is skipped and execution goes on, so a bad field can give a partial
         ' entry or none at all, with no error raised.
@@ -216,9 +216,9 @@ Public Class Form1
             Else
                 ' Bit 1 chooses pocket A or B; the HomePLC entry ignores this bit.
                 If (e.Status And 1) = 0 Then
-                    urjig = "A"
+                    Tasca = "A"
                 Else
-                    urjig = "B"
+                    Tasca = "B"
                 End If
                 If (e.Status And 2) = 0 Then
                     TipoT = "Present"
@@ -230,7 +230,7 @@ Public Class Form1
                 Else
                     Switch = "1"
                 End If
-                ListBox1.Items.Add("Pocket " + urjig + " Card n. " + Microsoft.VisualBasic.Right("     " + Trim(Str(e.Card)), 5) + " " + TipoT + " " + e.xHour + "  " + e.xDate + "  Switch -> " + Switch + "   " + Errcode)
+                ListBox1.Items.Add("Pocket " + Tasca + " Card n. " + Microsoft.VisualBasic.Right("     " + Trim(Str(e.Card)), 5) + " " + TipoT + " " + e.xHour + "  " + e.xDate + "  Switch -> " + Switch + "   " + Errcode)
 
             End If
 

@@ -268,13 +268,12 @@ namespace TestXComm31
             [MethodImpl(MethodImplOptions.Synchronized)]
             [DebuggerNonUserCode()]
             set {
-                EventHandler obj = Timer2_Tick;
                 if (_Timer2 != null) {
-                    _Timer2.Tick -= obj;
+                    _Timer2.Tick -= Timer2_Tick;
                 }
                 _Timer2 = value;
                 if (_Timer2 != null) {
-                    _Timer2.Tick += obj;
+                    _Timer2.Tick += Timer2_Tick;
                 }
             }
         }
@@ -295,13 +294,12 @@ namespace TestXComm31
             [MethodImpl(MethodImplOptions.Synchronized)]
             [DebuggerNonUserCode()]
             set {
-                KeyEventHandler obj = Text3_KeyDown;
                 if (__Text_3 != null) {
-                    __Text_3.KeyDown -= obj;
+                    __Text_3.KeyDown -= Text3_KeyDown;
                 }
                 __Text_3 = value;
                 if (__Text_3 != null) {
-                    __Text_3.KeyDown += obj;
+                    __Text_3.KeyDown += Text3_KeyDown;
                 }
             }
         }
@@ -316,13 +314,12 @@ namespace TestXComm31
             [MethodImpl(MethodImplOptions.Synchronized)]
             [DebuggerNonUserCode()]
             set {
-                KeyEventHandler obj = Text3_KeyDown;
                 if (__Text_2 != null) {
-                    __Text_2.KeyDown -= obj;
+                    __Text_2.KeyDown -= Text3_KeyDown;
                 }
                 __Text_2 = value;
                 if (__Text_2 != null) {
-                    __Text_2.KeyDown += obj;
+                    __Text_2.KeyDown += Text3_KeyDown;
                 }
             }
         }
@@ -337,13 +334,12 @@ namespace TestXComm31
             [MethodImpl(MethodImplOptions.Synchronized)]
             [DebuggerNonUserCode()]
             set {
-                KeyEventHandler obj = Text3_KeyDown;
                 if (__Text_1 != null) {
-                    __Text_1.KeyDown -= obj;
+                    __Text_1.KeyDown -= Text3_KeyDown;
                 }
                 __Text_1 = value;
                 if (__Text_1 != null) {
-                    __Text_1.KeyDown += obj;
+                    __Text_1.KeyDown += Text3_KeyDown;
                 }
             }
         }
@@ -358,13 +354,12 @@ namespace TestXComm31
             [MethodImpl(MethodImplOptions.Synchronized)]
             [DebuggerNonUserCode()]
             set {
-                KeyEventHandler obj = Text3_KeyDown;
                 if (__Text_0 != null) {
-                    __Text_0.KeyDown -= obj;
+                    __Text_0.KeyDown -= Text3_KeyDown;
                 }
                 __Text_0 = value;
                 if (__Text_0 != null) {
-                    __Text_0.KeyDown += obj;
+                    __Text_0.KeyDown += Text3_KeyDown;
                 }
             }
         }

@@ -121,7 +121,7 @@ namespace TestXComm31
 		}
 		public void NumTrans_Click(object eventSender, System.EventArgs eventArgs)
 		{
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			// Val turns empty or non-numeric text into 0. The checked cast throws
 			// OverflowException for addresses outside the short range, and the same holds wherever
 			// Text2, Text5 or NumInput are converted this way.
@@ -240,7 +240,7 @@ namespace TestXComm31
 			string MLoc;
 			MLoc = Interaction.InputBox("Inserire il Messaggio",
 			"Messaggio Vocale Locale", (Strings.Left("Messaggio Vocale locale", 0) + "Messaggio Vocale locale"), -1, -1);
-			short tmpFlag = (short)0;
+			short tmpFlag = 0;
 			XComm1.LocalVoice(MLoc, ref tmpFlag);
 		}
 		public void NetMessage_Click(object eventSender, System.EventArgs eventArgs)
@@ -248,31 +248,31 @@ namespace TestXComm31
 			string MNet;
 			MNet = Interaction.InputBox("Inserire il Messaggio",
 			"Messaggio Vocale Networks", (Strings.Left("Messaggio Vocale Networks", 0) + "Messaggio Vocale Networks"), -1, -1);
-			short tmpFlag = (short)0;
+			short tmpFlag = 0;
 			XComm1.VoiceOnTheNet(MNet, ref tmpFlag);
 		}
 		public void LedOff_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			if (Operators.CompareString(LocPassW, "", false) == 0)
-				Interaction.MsgBox("Inserire una password valita!", MsgBoxStyle.Information, (object)null);
+				Interaction.MsgBox("Inserire una password valita!", MsgBoxStyle.Information, null);
 			int tmpLee;
 			tmpLee = 0;
 			short tmpFlag, tmpPos, tmpLoc;
-			tmpFlag = (short)0;
+			tmpFlag = 0;
 			tmpPos = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-			tmpLoc = (short)1;
+			tmpLoc = 1;
 			XComm1.SetLedPRX((short)tmpLee, ref tmpFlag, ref tmpPos, ref tmpLoc, ref LocPassW);
 		}
 		public void LedON_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			if (Operators.CompareString(LocPassW, "", false) == 0)
-				Interaction.MsgBox("Inserire una password valita!", MsgBoxStyle.Information, (object)null);
+				Interaction.MsgBox("Inserire una password valita!", MsgBoxStyle.Information, null);
 			int tmpLee;
 			tmpLee = 1;
 			short tmpFlag, tmpPos, tmpLoc;
-			tmpFlag = (short)0;
+			tmpFlag = 0;
 			tmpPos = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-			tmpLoc = (short)1;
+			tmpLoc = 1;
 			XComm1.SetLedPRX((short)tmpLee, ref tmpFlag, ref tmpPos, ref tmpLoc, ref LocPassW);
 		}
 		public void FlashFast_Click(object eventSender, System.EventArgs eventArgs)
@@ -280,9 +280,9 @@ namespace TestXComm31
 			int tmpLee;
 			tmpLee = 6;
 			short tmpFlag, tmpPos, tmpLoc;
-			tmpFlag = (short)2;
+			tmpFlag = 2;
 			tmpPos = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-			tmpLoc = (short)1;
+			tmpLoc = 1;
 			XComm1.SetLedPRX((short)tmpLee, ref tmpFlag, ref tmpPos, ref tmpLoc, ref LocPassW);
 		}
 		public void FlashSlow_Click(object eventSender, System.EventArgs eventArgs)
@@ -290,9 +290,9 @@ namespace TestXComm31
 			int tmpLee;
 			tmpLee = 5;
 			short tmpFlag, tmpPos, tmpLoc;
-			tmpFlag = (short)2;
+			tmpFlag = 2;
 			tmpPos = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-			tmpLoc = (short)1;
+			tmpLoc = 1;
 			XComm1.SetLedPRX((short)tmpLee, ref tmpFlag, ref tmpPos, ref tmpLoc, ref LocPassW);
 		}
 		public void Photo_Click(object eventSender, System.EventArgs eventArgs)
@@ -305,7 +305,7 @@ namespace TestXComm31
 			string tmpPath;
 			tmpPath = "C:\\Test Comando Photo da XComm";
 			short cameraMode;
-			cameraMode = (short)1;
+			cameraMode = 1;
 			XComm1.MyVideo(handle, ref tmpPath, ref cameraMode);
 		}
 		public void PhotoWS_Click(object eventSender, System.EventArgs eventArgs)
@@ -323,7 +323,7 @@ namespace TestXComm31
 			int DBSrv;
 			DBSrv = 1;
 			short FlagVideo;
-			FlagVideo = (short)1;
+			FlagVideo = 1;
 			string strMessage;
 			strMessage = Conversions.ToString(0);
 			// The driver is notified before Photo1 closes, while the picture box that receives
@@ -335,16 +335,16 @@ namespace TestXComm31
 		{
 			string fileOut;
 			fileOut = "C:\\Test Comando Frame da Obj XComm";
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			XComm1.FrameCapture(fileOut, ref tmpLoc);
 		}
 		public void Capture_Renamed_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			string fileOut;
 			fileOut = "C:\\Test Video capture da Obj XComm";
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			// The first argument, 10, is passed as a fixed value for the capture.
-			XComm1.VideoCapture((short)10, ref fileOut, ref tmpLoc);
+			XComm1.VideoCapture(10, ref fileOut, ref tmpLoc);
 		}
 		public void Lower_Click(object eventSender, System.EventArgs eventArgs)
 		{
@@ -355,7 +355,7 @@ namespace TestXComm31
 			// Val reads the leading number of the input. A cancelled box returns an empty string,
 			// which gives 0.
 			LoLim = checked((short)Math.Round(Conversion.Val(strTmp)));
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			XComm1.SetLowerLimit(LoLim, ref tmpLoc);
 		}
 		public void Upper_Click(object eventSender, System.EventArgs eventArgs)
@@ -365,7 +365,7 @@ namespace TestXComm31
 			strTmp = Interaction.InputBox("Inserire il limite superiore del Motion control",
 			"Motion Control", "25", -1, -1);
 			LoLim = checked((short)Math.Round(Conversion.Val(strTmp)));
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			XComm1.SetUpperLimit(LoLim, ref tmpLoc);
 		}
 		private void XComm1_VideoMotionAlarm(object eventSender, AxDrive_Xcomm.__XComm_VideoMotionAlarmEvent eventArgs)
@@ -382,18 +382,18 @@ namespace TestXComm31
 				case 0 /*BL Off */:
 					tmp_cmd = 0x2;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.WriteDSPBackLight(Conversions.ToString(0), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
 				case 1 /*BL On */:
 					tmp_cmd = 0x2;
-					l_addr = (short)1;
+					l_addr = 1;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
 					XComm1.WriteDSPBackLight(Conversions.ToString(1), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
 				case 2 /*BL 30 Sec. */:
 					tmp_cmd = 0x1e;
-					l_addr = (short)1;
+					l_addr = 1;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
 					XComm1.WriteDSPBackLight(Conversions.ToString(2), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
@@ -409,18 +409,18 @@ namespace TestXComm31
 				case 0 /*Off */:
 					tmp_cmd = 0x2;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.WriteDSPBuzzer(Conversions.ToString(0), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
 				case 1 /*ON Bistabile */:
 					tmp_cmd = 0x2;
-					l_addr = (short)1;
+					l_addr = 1;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
 					XComm1.WriteDSPBuzzer(Conversions.ToString(3), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
 				case 2 /*ON Monostabile*/:
 					tmp_cmd = 0x2;
-					l_addr = (short)1;
+					l_addr = 1;
 					Tempo = checked((short)Math.Round(Conversion.Val(Text5.Text)));
 					XComm1.WriteDSPBuzzer(Conversions.ToString(2), ref tmp_cmd, ref Tempo, ref l_addr, ref LocPassW);
 					break;
@@ -434,27 +434,27 @@ namespace TestXComm31
 			{
 				case 0 /* ON 1 Riga*/:
 					row1 = "  ***  XCOMM  ***";
-					row_num = (short)1;
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_num = 1;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWriteMsg(row1, ref row_num, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 1 /* ON 3 Righe*/:
 					row1 = "  ***  Riga1  ***";
 					row2 = "       RIGA2";
 					row3 = "       RIGA3";
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWrite3Msg(row1, ref row2, ref row3, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 2 /* ON 4 Righe*/:
@@ -462,21 +462,21 @@ namespace TestXComm31
 					row2 = "       RIGA2";
 					row3 = "       RIGA3";
 					row4 = "       RIGA4";
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWrite4Msg(row1, ref row2, ref row3, ref row4, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 3 /* ON 0 */:
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					// IH is queried with code 57 for this display. When it returns false,
 					// AbilitaConfigDSP(1) runs before the setting string is written.
-					if (!XComm1.IH((short)57, ref dsp_addr, ref l_addr))
+					if (!XComm1.IH(57, ref dsp_addr, ref l_addr))
 					{
 						AbilitaConfigDSP(1);
 					}
@@ -486,19 +486,19 @@ namespace TestXComm31
 					// The address is read again from Text5 because the ref call above may have
 					// changed dsp_addr and l_addr.
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.WriteDSPSetting(row1, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 4 /* ON 1*/:
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
-					if (!XComm1.IH((short)57, ref dsp_addr, ref l_addr))
+					l_addr = 1;
+					if (!XComm1.IH(57, ref dsp_addr, ref l_addr))
 					{
 						AbilitaConfigDSP(1);
 					}
 					row1 = "\u001f\0";
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.WriteDSPSetting(row1, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 5 /* ON 1 + Dup */:
@@ -506,27 +506,27 @@ namespace TestXComm31
 					// suffix always starts at position 21. The "Dup" cases rely on that fixed
 					// offset.
 					row1 = Strings.Left("  ***  XCOMM  ***                    ", 20) + "133";
-					row_num = (short)1;
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_num = 1;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWriteMsg(row1, ref row_num, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 6 /* ON 3 Righe + Dup*/:
 					row1 = "  ***  XCOMM  ***";
 					row2 = "       RIGA2";
 					row3 = Strings.Left("       RIGA3                    ", 20) + "113";
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWrite3Msg(row1, ref row2, ref row3, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 7 /* ON 4 Righe + Dup*/:
@@ -534,19 +534,19 @@ namespace TestXComm31
 					row2 = "       RIGA2";
 					row3 = "       RIGA3";
 					row4 = Strings.Left("       RIGA4                    ", 20) + "100";
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)2;
-					Tempo = (short)1;
-					mode = (short)2;
+					row_on = 0;
+					row_inv = 0;
+					song = 2;
+					Tempo = 1;
+					mode = 2;
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWrite4Msg(row1, ref row2, ref row3, ref row4, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 				case 8:
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
-					if (!XComm1.IH((short)57, ref dsp_addr, ref l_addr))
+					l_addr = 1;
+					if (!XComm1.IH(57, ref dsp_addr, ref l_addr))
 					{
 						AbilitaConfigDSP(1);
 					}
@@ -556,15 +556,15 @@ namespace TestXComm31
 					// Twenty spaces followed by "T06" put the suffix at the same offset, with no
 					// visible text on the row.
 					row4 = Strings.Left("                    ", 20) + "T06";
-					row_on = (short)0;
-					row_inv = (short)0;
-					song = (short)0;
-					Tempo = (short)0;
-					mode = (short)0;
+					row_on = 0;
+					row_inv = 0;
+					song = 0;
+					Tempo = 0;
+					mode = 0;
 					// The address is read again after the IH call for the same reason, since the
 					// ref arguments may have been changed.
 					dsp_addr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-					l_addr = (short)1;
+					l_addr = 1;
 					XComm1.DSPWrite4Msg(row1, ref row2, ref row3, ref row4, ref row_on, ref row_inv, ref song, ref Tempo, ref mode, ref dsp_addr, ref l_addr, ref LocPassW);
 					break;
 			}
@@ -581,7 +581,7 @@ namespace TestXComm31
 			short Index = LblF.GetIndex((Label)eventSender);
 			// Reset della Label corrispondente a F1 o F2 etc! Aggiorna il Display DSP PC!
 			short dspAddr = checked((short)Math.Round(Conversion.Val(Text5.Text)));
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			XComm1.ResetButtonDSP(checked((short)(Index + 1)), ref dspAddr, ref tmpLoc, ref LocPassW);
 		}
 		private void XComm1_ResetButtonDSPEvent(object eventSender, AxDrive_Xcomm.__XComm_ResetButtonDSPEvent eventArgs)
@@ -596,38 +596,38 @@ namespace TestXComm31
 			if (eventArgs.ind != Conversion.Val(Text5.Text)) return;
 			stato = eventArgs.f1;
 			if (stato)
-				LblF[(short)0].BackColor = Color.Lime;
+				LblF[0].BackColor = Color.Lime;
 			else
 			{
-				LblF[(short)0].BackColor = Color.White;
+				LblF[0].BackColor = Color.White;
 			}
 			stato = eventArgs.f2;
 			if (stato)
-				LblF[(short)1].BackColor = Color.Lime;
+				LblF[1].BackColor = Color.Lime;
 			else
 			{
-				LblF[(short)1].BackColor = Color.White;
+				LblF[1].BackColor = Color.White;
 			}
 
 			stato = eventArgs.f3;
 			if (stato)
-				LblF[(short)2].BackColor = Color.Lime;
+				LblF[2].BackColor = Color.Lime;
 			else
 			{
-				LblF[(short)2].BackColor = Color.White;
+				LblF[2].BackColor = Color.White;
 			}
 			stato = eventArgs.f4;
 			if (stato)
-				LblF[(short)3].BackColor = Color.Lime;
+				LblF[3].BackColor = Color.Lime;
 			else
 			{
-				LblF[(short)3].BackColor = Color.White;
+				LblF[3].BackColor = Color.White;
 			}
 		}
 		private void Command5_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			// Codice di Reset Ingressi su scheda DIODAx da DSP!
-			short tmpLoc = (short)1;
+			short tmpLoc = 1;
 			XComm1.ResetInput(checked((short)Math.Round(Conversion.Val(Text2.Text))), ref tmpLoc, ref LocPassW);
 		}
 		private void Command6_Click(object eventSender, System.EventArgs eventArgs)
@@ -635,7 +635,7 @@ namespace TestXComm31
 			short tmpPos, tmpAdd, tmpLoc;
 			tmpPos = checked((short)Math.Round(Conversion.Val(NumInput.Text)));
 			tmpAdd = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-			tmpLoc = (short)1;
+			tmpLoc = 1;
 			XComm1.ResetOneInput(tmpPos, ref tmpAdd, ref tmpLoc, ref LocPassW);
 		}
 		private void Command18_Click(object eventSender, System.EventArgs eventArgs)
@@ -654,7 +654,7 @@ namespace TestXComm31
 				slave = Conversions.ToShort(this.slave.Text);
 				sendslave = true;
 				tmpAdd = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-				tmpLoc = (short)1;
+				tmpLoc = 1;
 				XComm1.ResetOneInputIO(tmpPos, ref master, ref slave, ref sendslave, ref tmpAdd, ref tmpLoc, ref LocPassW);
 			}
 			else
@@ -664,7 +664,7 @@ namespace TestXComm31
 				tmpAddSlave = Conversions.ToShort(this.slave.Text);
 				sendslave = false;
 				tmpAdd = checked((short)Math.Round(Conversion.Val(Text2.Text)));
-				tmpLoc = (short)1;
+				tmpLoc = 1;
 				XComm1.ResetOneInputIO(tmpPosSlave, ref tmpLocS, ref tmpAddSlave, ref sendslave, ref tmpAdd, ref tmpLoc, ref LocPassW);
 			}
 		}

@@ -252,11 +252,11 @@ internal partial class Player : Form
 		string key = "Sys";
 		string defaultValue = "*";
 		ABS_Root = My.MyProject.Forms.Form1.XComm1.IntSyswin(3, ref file, ref section, ref key, ref defaultValue);
-		for (short num = 1; num <= 5; num++)
+		for (short player = 1; player <= 5; player++)
 		{
-			if (Option1[num].Checked)
+			if (Option1[player].Checked)
 			{
-				Id_Player = num;
+				Id_Player = player;
 			}
 		}
 		if (Option1[900].Checked)
@@ -273,10 +273,10 @@ internal partial class Player : Form
 
 	private void List1_SelectedIndexChanged(object eventSender, EventArgs eventArgs)
 	{
-		string text = List1.Text;
+		string item = List1.Text;
 		short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
 		short arg = 1;
-		string value = Support.Format(Conversion.Val(Strings.Mid(text, 1, 3)), "00", Constants.vbSunday, Constants.vbFirstJan1) + ":00:00:00";
+		string value = Support.Format(Conversion.Val(Strings.Mid(item, 1, 3)), "00", Constants.vbSunday, Constants.vbFirstJan1) + ":00:00:00";
 		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_TRACK", ref id, ref arg, ref value);
 	}
 
@@ -294,11 +294,11 @@ internal partial class Player : Form
 		if (Conversions.ToBoolean(NewLateBinding.LateGet(eventSender, null, "Checked", new object[0], null, null, null)))
 		{
 			short index = Option1.GetIndex((RadioButton)eventSender);
-			for (short num = 1; num <= 5; num++)
+			for (short player = 1; player <= 5; player++)
 			{
-				if (Option1[num].Checked)
+				if (Option1[player].Checked)
 				{
-					Id_Player = num;
+					Id_Player = player;
 					short id = (short)Math.Round(Conversion.Val(Conversions.ToString(Id_Player)));
 					short arg = 1;
 					My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("GET_VOL", ref id, ref arg);
@@ -393,21 +393,21 @@ internal partial class Player : Form
 		short arg = 1;
 		string value = Strings.Trim(Conversions.ToString(SliderBal.Value));
 		My.MyProject.Forms.Form1.XComm1.MultimediaPlayer("SET_BAL", ref id, ref arg, ref value);
-		short num = (short)Math.Round(Conversion.Int((SliderBal.Value - 127.0) / 1.27));
-		string text;
-		if (num == 0)
+		short percent = (short)Math.Round(Conversion.Int((SliderBal.Value - 127.0) / 1.27));
+		string position;
+		if (percent == 0)
 		{
-			text = "   CENTER";
+			position = "   CENTER";
 		}
-		else if (num < 0)
+		else if (percent < 0)
 		{
-			text = Strings.Right("   " + Conversions.ToString(Math.Abs(num)), 3) + "% LEFT";
+			position = Strings.Right("   " + Conversions.ToString(Math.Abs(percent)), 3) + "% LEFT";
 		}
 		else
 		{
-			text = Strings.Right("   " + Conversions.ToString(num), 3) + "% RIGHT";
+			position = Strings.Right("   " + Conversions.ToString(percent), 3) + "% RIGHT";
 		}
-		LabelInfo.Text = "BALANCE:" + text;
+		LabelInfo.Text = "BALANCE:" + position;
 	}
 
 	private void Player_MouseMove(object eventSender, MouseEventArgs eventArgs)

@@ -44,43 +44,43 @@ namespace TestXComm31
 		public void dimmerx_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			short i = dimmerx.GetIndex((ToolStripMenuItem) eventSender);
-			string a2Codice = null;
+			string codice = null;
 			// Val returns 0 for non-numeric text. The checked cast throws OverflowException if the
 			// value falls outside the short range.
-			short a3Scala = checked((short) Math.Round(Conversion.Val(Text2.Text)));
-			short a4Numero = 1;
+			short scala = checked((short) Math.Round(Conversion.Val(Text2.Text)));
+			short numero = 1;
 			// Menu indexes 0 to 2 send scenes 1 to 3, and index 3 sends scene 0.
 			switch (i) {
 				case 0:
-					XComm1.CommandScene(Conversions.ToString(1), ref a3Scala, ref a4Numero);
+					XComm1.CommandScene(Conversions.ToString(1), ref scala, ref numero);
 					break;
 				case 1:
-					XComm1.CommandScene(Conversions.ToString(2), ref a3Scala, ref a4Numero);
+					XComm1.CommandScene(Conversions.ToString(2), ref scala, ref numero);
 					break;
 				case 2:
-					XComm1.CommandScene(Conversions.ToString(3), ref a3Scala, ref a4Numero);
+					XComm1.CommandScene(Conversions.ToString(3), ref scala, ref numero);
 					break;
 				case 3:
-					XComm1.CommandScene(Conversions.ToString(0), ref a3Scala, ref a4Numero);
+					XComm1.CommandScene(Conversions.ToString(0), ref scala, ref numero);
 					break;
 				case 4:
 					List1.Items.Clear();
-					XComm1.ReadDimmer(a3Scala, ref a4Numero);
+					XComm1.ReadDimmer(scala, ref numero);
 					break;
 				case 5:
-					a2Codice = a2Codice + "Inserire un nuovo valore";
-					a2Codice = Interaction.InputBox(a2Codice, "Set Dimmer", Conversions.ToString(52), -1, -1);
-					short a5Parita = 1;
+					codice = codice + "Inserire un nuovo valore";
+					codice = Interaction.InputBox(codice, "Set Dimmer", Conversions.ToString(52), -1, -1);
+					short parita = 1;
 					// Values below 1 or above 100 are rejected. An empty or cancelled input gives
 					// Val 0, so it is caught here as well.
-					if (Conversion.Val(a2Codice) < 1 | Conversion.Val(a2Codice) > 100)
+					if (Conversion.Val(codice) < 1 | Conversion.Val(codice) > 100)
 					{
 						Interaction.MsgBox("ATTENZIONE: Inserire un numero tra 0% e 100%", MsgBoxStyle.Exclamation, null);
 					}
-					else if (!(Operators.CompareString(a2Codice, "", false) == 0))
+					else if (!(Operators.CompareString(codice, "", false) == 0))
 					{
-						short a6Valore = checked((short) Math.Round(Conversion.Val(a2Codice)));
-						XComm1.WriteDimmer(4, ref a6Valore, ref a3Scala, ref a5Parita);
+						short valore = checked((short) Math.Round(Conversion.Val(codice)));
+						XComm1.WriteDimmer(4, ref valore, ref scala, ref parita);
 					}
 					break;
 			}
@@ -88,52 +88,52 @@ namespace TestXComm31
 		public void Mail_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			short i = Mail.GetIndex((ToolStripMenuItem) eventSender);
-			short a5Show = 0;
-			string a3Subject = null;
-			string a4Msg = null;
+			short show = 0;
+			string subject = null;
+			string msg = null;
 			switch (i) {
 				case 0:
-					a3Subject = "Test XComm++";
-					a5Show = 1;
-					a4Msg = "pippo";
-					XComm1.Send_E_Mail("info@mailserver.example", ref a3Subject, ref a5Show, ref a4Msg);
+					subject = "Test XComm++";
+					show = 1;
+					msg = "pippo";
+					XComm1.Send_E_Mail("info@mailserver.example", ref subject, ref show, ref msg);
 					break;
 				case 1:
-					a3Subject = "Nuovo Subject";
-					a5Show = 1;
-					a4Msg = "pippo";
-					XComm1.Send_E_Mail("subject@@", ref a3Subject, ref a5Show, ref a4Msg);
+					subject = "Nuovo Subject";
+					show = 1;
+					msg = "pippo";
+					XComm1.Send_E_Mail("subject@@", ref subject, ref show, ref msg);
 					break;
 			}
 		}
 		public void setRele_Click(object eventSender, System.EventArgs eventArgs)
 		{
 			short i = setRele.GetIndex((ToolStripMenuItem) eventSender);
-			int a3Bit = 0;
-			short a4Value = 0;
-			short a5Mode = 0;
-			string a6ip = null;
+			int bit = 0;
+			short value = 0;
+			short mode = 0;
+			string ip = null;
 			switch (i) {
 				case 0:
-					a3Bit = 500;
-					a4Value = 4;
-					a5Mode = 1;
-					a6ip = "pippo";
-					XComm1.SetOutPrx(a3Bit, ref a4Value, ref a5Mode, ref a6ip);
+					bit = 500;
+					value = 4;
+					mode = 1;
+					ip = "pippo";
+					XComm1.SetOutPrx(bit, ref value, ref mode, ref ip);
 					break;
 				case 1:
-					a3Bit = 65535;
-					a5Mode = 4;
-					a4Value = 1;
-					a6ip = "pippo";
-					XComm1.SetOutPrx(a3Bit, ref a5Mode, ref a4Value, ref a6ip);
+					bit = 65535;
+					mode = 4;
+					value = 1;
+					ip = "pippo";
+					XComm1.SetOutPrx(bit, ref mode, ref value, ref ip);
 					break;
 				case 2:
-					a3Bit = 0;
-					a5Mode = 4;
-					a4Value = 1;
-					a6ip = "pippo";
-					XComm1.SetOutPrx(a3Bit, ref a5Mode, ref a4Value, ref a6ip);
+					bit = 0;
+					mode = 4;
+					value = 1;
+					ip = "pippo";
+					XComm1.SetOutPrx(bit, ref mode, ref value, ref ip);
 					break;
 			}
 		}
@@ -151,11 +151,11 @@ namespace TestXComm31
 			// that tick.
 			double addressValue = Math.Round(Conversion.Val(IndCass.Text));
 			if (addressValue < short.MinValue || addressValue > short.MaxValue) return;
-			short a2Address = (short) addressValue;
-			short a3Numero = 67;
-			short a4Index = 1;
+			short address = (short) addressValue;
+			short numero = 67;
+			short index = 1;
 			// Shape3 is shown whenever IH returns false.
-			Shape3.Visible = !XComm1.IH(a3Numero, ref a2Address, ref a4Index);
+			Shape3.Visible = !XComm1.IH(numero, ref address, ref index);
 		}
 		
 		private void XComm1_HPReadLogCard(System.Object eventSender, AxDrive_Xcomm.__XComm_HPReadLogCardEvent eventArgs)

@@ -14,11 +14,11 @@ namespace TestXComm31 {
             string address = Text3.Text;
             short optA = 1;
             short optB = 1;
-            bool flag = false;
+            bool shortDt = false;
             TextBox valueBox = Text2;
             string value = valueBox.Text;
             string dummy = "pippo";
-            int result = xcomm.DT(address, ref optA, ref optB, ref flag, ref value, ref dummy);
+            int result = xcomm.DT(address, ref optA, ref optB, ref shortDt, ref value, ref dummy);
             valueBox.Text = value;
             resultBox.Text = Conversions.ToString(result);
 		}
@@ -240,11 +240,11 @@ namespace TestXComm31 {
             string address = Text3.Text;
             short optA = 1;
             short optB = 1;
-            bool flag = true;
+            bool shortDt = true;
             TextBox valueBox = Text2;
             string value = valueBox.Text;
             string dummy = "pippo";
-            int result = xcomm.LDT(address, ref optA, ref optB, ref flag, ref value, ref dummy);
+            int result = xcomm.LDT(address, ref optA, ref optB, ref shortDt, ref value, ref dummy);
             valueBox.Text = value;
             resultBox.Text = Conversions.ToString(result);
 		}
@@ -375,18 +375,18 @@ namespace TestXComm31 {
                 string timerAddress = Conversions.ToString(1000);
                 optB = 1;
                 optA = 1;
-                bool flag = false;
+                bool shortDt = false;
                 textB = Conversions.ToString((int)Check4.CheckState);
                 textA = "pippo";
-                timerComm.DT(timerAddress, ref optB, ref optA, ref flag, ref textB, ref textA);
+                timerComm.DT(timerAddress, ref optB, ref optA, ref shortDt, ref textB, ref textA);
                 AxDrive_Xcomm.AxXComm longTimerComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
                 string longTimerAddress = Conversions.ToString(5);
                 optB = 1;
                 optA = 1;
-                flag = false;
+                shortDt = false;
                 textB = Conversions.ToString((int)Check5.CheckState);
                 textA = "pippo";
-                longTimerComm.LDT(longTimerAddress, ref optB, ref optA, ref flag, ref textB, ref textA);
+                longTimerComm.LDT(longTimerAddress, ref optB, ref optA, ref shortDt, ref textB, ref textA);
                 AxDrive_Xcomm.AxXComm setValueComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
                 string setValueAddress = Conversions.ToString(6);
                 optB = 1;

@@ -1090,8 +1090,7 @@ namespace TestXComm31
 			short Shift = (short) ((int) System.Windows.Forms.Control.ModifierKeys / 0x10000);
 			float X = (float) Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsX(eventArgs.X);
 			float Y = (float) Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsY(eventArgs.Y);
-			string gong = null;
-			gong = "000";
+			string gong = "000";
 			StringType.MidStmtStr(ref gong, 1, 1, Conversions.ToString((int) ChkRdFlag[5].CheckState));
 			StringType.MidStmtStr(ref gong, 2, 1, Conversions.ToString((int) ChkRdFlag[6].CheckState));
 			StringType.MidStmtStr(ref gong, 3, 1, Conversions.ToString((int) ChkRdFlag[7].CheckState));
@@ -1117,9 +1116,8 @@ namespace TestXComm31
 		{
 			My.MyProject.Forms.Form1.XComm1.SysCnf("RefreshRecorder");
 			AxDrive_Xcomm.AxXComm xcomm = My.MyProject.Forms.Form1.XComm1;
-			int first = 1;
 			short count = 1;
-			xcomm.ReadCard(first, ref count);
+			xcomm.ReadCard(1, ref count);
 		}
 	}
 }

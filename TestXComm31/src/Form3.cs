@@ -1116,8 +1116,8 @@ namespace TestXComm31
 		{
 			My.MyProject.Forms.Form1.XComm1.SysCnf("RefreshRecorder");
 			AxDrive_Xcomm.AxXComm xcomm = My.MyProject.Forms.Form1.XComm1;
-			short count = 1;
-			xcomm.ReadCard(1, ref count);
+			short srv = 1;
+			xcomm.ReadCard(1, ref srv);
 		}
 	}
 }

@@ -1,6 +1,3 @@
-#pragma warning disable CS0162
-#pragma warning disable CS0219
-
 namespace TestXComm31
 {
 	using Microsoft.VisualBasic;

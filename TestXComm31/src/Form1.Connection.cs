@@ -70,9 +70,8 @@ namespace TestXComm31
 				DispTask = 1;
 				// Val reads the leading number of the text and gives 0 when there is none; a value
 				// outside the short range is not read.
-				double DispAddr = Math.Round(Conversion.Val(Text5.Text));
-				if (DispAddr >= short.MinValue && DispAddr <= short.MaxValue) {
-					XComm1.ReadDisplay(checked((short)DispAddr), ref DispTask);
+				if (Module1.TryValShort(Text5.Text, out short DispAddr)) {
+					XComm1.ReadDisplay(DispAddr, ref DispTask);
 				}
 			}
 		}

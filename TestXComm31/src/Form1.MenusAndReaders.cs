@@ -149,9 +149,7 @@ namespace TestXComm31
 		{
 			// A non-numeric address becomes 0. A value outside the short range is skipped on
 			// that tick.
-			double addressValue = Math.Round(Conversion.Val(IndCass.Text));
-			if (addressValue < short.MinValue || addressValue > short.MaxValue) return;
-			short address = (short) addressValue;
+			if (!Module1.TryValShort(IndCass.Text, out short address)) return;
 			short numero = 67;
 			short index = 1;
 			// Shape3 is shown whenever IH returns false.

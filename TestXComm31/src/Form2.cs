@@ -410,8 +410,7 @@ namespace TestXComm31 {
             AxDrive_Xcomm.AxXComm ioComm;
             short ioAddress;
             Drive_Xcomm.Flag io;
-            double ioValue = Math.Round(Conversion.Val(Text18.Text));
-            if (ioValue < short.MinValue || ioValue > short.MaxValue) return;
+            if (!Module1.TryValShort(Text18.Text, out _)) return;
 
             ioComm = TestXComm31.My.MyProject.Forms.Form1.XComm1;
             ioAddress = checked((short)Math.Round(Conversion.Val(Text18.Text)));

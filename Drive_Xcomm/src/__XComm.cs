@@ -19,7 +19,7 @@ namespace Drive_Xcomm
         /// dispatch layer. Arguments are bound by position within each call, so parameter order and
         /// width must match the source's declaration exactly.
         /// </summary>
-        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x42)]
+        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x25)]
         void AdditionalData([In] int Code, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data1, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data2, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data3, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data4, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data5);
         /// <summary>
         /// Every parameter marked In, Out is passed by reference across the COM boundary, so a
@@ -251,7 +251,7 @@ namespace Drive_Xcomm
         void StatusOnOffDALI([In] int MasterIO, [In, MarshalAs(UnmanagedType.I4), Out] ref int SlaveIO, [In, Out] ref Array Ballast, [MarshalAs(UnmanagedType.I2), In, Out] ref short V_Address, [Out, MarshalAs(UnmanagedType.I2), In] ref short Ind, [MarshalAs(UnmanagedType.I2), In, Out] ref short Srv);
         [DispId(0x36), PreserveSig, MethodImpl(MethodImplOptions.InternalCall)]
         void SubWatchdogHotel([In, MarshalAs(UnmanagedType.BStr)] string Data, [Out, MarshalAs(UnmanagedType.I2), In] ref short V_Address, [Out, MarshalAs(UnmanagedType.I2), In] ref short Ind, [Out, MarshalAs(UnmanagedType.I2), In] ref short Srv);
-        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x29)]
+        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x1d)]
         void VideoMotionAlarm([In, MarshalAs(UnmanagedType.BStr)] string HostIP, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string hostname, [In, Out] ref short Srv);
         [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x30)]
         void Watchdog([In] bool Status, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data, [In, Out] ref short V_Address, [In, Out] ref short Ind, [In, Out] ref short Srv);

@@ -21,7 +21,7 @@ namespace XC_NET
         void XServerFault();
         [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x24)]
         void ReadCardRecorder([In] int CodeImp, [In, Out] ref int CardNum, [In, Out] ref short level, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string DateScad, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string HourScad);
-        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x42)]
+        [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(0x25)]
         void AdditionalData([In] int Code, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data1, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data2, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data3, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data4, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string Data5);
     }
 

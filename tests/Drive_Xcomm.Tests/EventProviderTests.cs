@@ -1,5 +1,7 @@
 using System;
 using System.Collections.Generic;
+using System.Linq;
+using System.Runtime.InteropServices;
 using System.Runtime.InteropServices.ComTypes;
 using Drive_Xcomm;
 using Xunit;
@@ -57,5 +59,16 @@ public class EventProviderTests
         point.RaiseXCommRX("again", ref code);
         Assert.Equal(new[] { "hello" }, seenByFirst);
         Assert.Equal(new[] { "hello", "again" }, seenBySecond);
+    }
+
+    [Fact]
+    public void EachEventOfTheSourceHasItsOwnDispatchId()
+    {
+        // the control's connection point calls a sink's event by its DispId alone
+        var shared = typeof(__XComm).GetMethods()
+            .GroupBy(m => ((DispIdAttribute)m.GetCustomAttributes(typeof(DispIdAttribute), false)[0]).Value)
+            .Where(g => g.Count() > 1)
+            .Select(g => string.Join("/", g.Select(m => m.Name)));
+        Assert.Empty(shared);
     }
 }
